@@ -1,0 +1,55 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents LBLselectComPort As Label
+    Friend WithEvents CBXcomport As ComboBox
+    Friend WithEvents CMDConnect As Button
+    Friend WithEvents CMDdisconnect As Button
+    Friend WithEvents Timer1 As Timer
+    Friend WithEvents SerialPort1 As IO.Ports.SerialPort
+    Friend WithEvents LBLsetMaxRange As Label
+    Friend WithEvents NUDsetpoint As NumericUpDown
+    Friend WithEvents LBLsetpoint As Label
+    Friend WithEvents LBLhysterese As Label
+    Friend WithEvents NUDhysterese As NumericUpDown
+    Friend WithEvents NUDdamp As NumericUpDown
+    Friend WithEvents LBLdamp As Label
+    Friend WithEvents LBLoffset As Label
+    Friend WithEvents NUDoffset As NumericUpDown
+    Friend WithEvents LBLgain As Label
+    Friend WithEvents NUDgain As NumericUpDown
+    Friend WithEvents TBXfactoryAccessCode As TextBox
+    Friend WithEvents LBLaccessCode As Label
+    Friend WithEvents CMDfactoryAccess As Button
+    Friend WithEvents CMDreadSample4 As Button
+    Friend WithEvents CMDreadSample3 As Button
+    Friend WithEvents CMDreadSample2 As Button
+    Friend WithEvents CMDreadSample1 As Button
+    Friend WithEvents LBLenterUnit As Label
+    Friend WithEvents LBLlampVoltage As Label
+    Friend WithEvents NUDsample1 As NumericUpDown
+    Friend WithEvents NUDsample2 As NumericUpDown
+    Friend WithEvents NUDsample3 As NumericUpDown
+    Friend WithEvents NUDsample4 As NumericUpDown
+    Friend WithEvents LBLadjustMeasSignal As Label
+    Friend WithEvents LBLrawReading As Label
+    Friend WithEvents NUDlampVoltage As NumericUpDown
+    Friend WithEvents NUDadjustMeasChSignal As NumericUpDown
+    Friend WithEvents LBLadjustRefSignal As Label
+    Friend WithEvents LBLmeasuringValue As Label
+    Friend WithEvents NUDadjustRefChSignal As NumericUpDown
+    Friend WithEvents CMDsafeToFile As Button
+    Friend WithEvents CMDreadFromFile As Button
+    Friend WithEvents SaveFileDialog1 As SaveFileDialog
+    Friend WithEvents OpenFileDialog1 As OpenFileDialog
+    Friend WithEvents LBLlamp_Led_Volt As Label
+    Friend WithEvents TBXmeasuringUnit As TextBox
+    Friend WithEvents LBLselectAOsignal As Label
+    Friend WithEvents NUDsetMaxRange As NumericUpDown
+    Friend WithEvents CMDsystemSet As Button
+    Friend WithEvents RDBSingleWavelenght As RadioButton
+    Friend WithEvents RDBdualWavelength As RadioButton
+    Friend WithEvents TableLayoutPanel1 As TableLayoutPanel
+    Friend WithEvents TableLayoutPanel2 As TableLayoutPanel
+    Friend WithEvents TableLayoutPanel3 As TableLayoutPanel
+End Class
