@@ -13,16 +13,16 @@ Partial Public Class Form1
         If ComPortNames.Length > 0 Then
             For i = 0 To ComPortNames.Length - 1
                 ' Single-digit names get a space after "COM" so the string sort puts them ahead of
-                ' two-digit ones: "COM10", "COM3" sort as "COM 3", "COM10". CInt throws for a name
-                ' with no number after its first three characters.
-                If CInt(ComPortNames(i).Substring(3)) < 10 Then
+                ' two-digit ones: "COM10", "COM3" sort as "COM 3", "COM10". Names that do not begin
+                ' with "COM", such as /dev/ttyUSB0 under Mono, are listed as they are.
+                If ComPortNames(i).StartsWith("COM") AndAlso CInt(ComPortNames(i).Substring(3)) < 10 Then
                     ComPortNames(i) = "COM " + ComPortNames(i).Substring(3)
                 End If
             Next
             System.Array.Sort(ComPortNames)
             For i = 0 To ComPortNames.Length - 1
                 ' Removes the padding space again after sorting, giving COM3, COM10.
-                ComPortNames(i) = "COM" + ComPortNames(i).Substring(3).Trim()
+                If ComPortNames(i).StartsWith("COM") Then ComPortNames(i) = "COM" + ComPortNames(i).Substring(3).Trim()
             Next
         End If
         For Each port In ComPortNames
@@ -106,6 +106,13 @@ Partial Public Class Form1
         ' Closed after the write so the command is handed to the port first.
         SerialPort1.Close()
 
+    End Sub
+    '***********************************************************************************************
+    Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
+        ' Mono never raises DataReceived, so the timer reads what the transmitter has sent.
+        If SerialPort1.IsOpen = True AndAlso SerialPort1.BytesToRead > 0 Then
+            SerialPort1_DataReceived(SerialPort1, Nothing)
+        End If
     End Sub
     '***********************************************************************************************
     Private Sub SerialPort1_DataReceived(sender As Object, e As SerialDataReceivedEventArgs) Handles SerialPort1.DataReceived
@@ -689,6 +696,60 @@ Partial Public Class Form1
             LBLUnitDisplay.BackColor = Color.White
         End If
 
+    End Sub
+
+    Private Sub Calculate_Transfer_ConcentrationValues()
+        ' The four calibration samples are a quarter, a half, three quarters and all of the
+        ' maximum range, as whole numbers: maximum range 200 gives 50, 100, 150 and 200.
+        Concentration1 = MaximumRange * 1 / 4
+        Concentration2 = MaximumRange * 2 / 4
+        Concentration3 = MaximumRange * 3 / 4
+        Concentration4 = MaximumRange * 4 / 4
+        If SerialPort1.IsOpen = True Then
+            Try
+                ' Commands 24 to 27 carry concentrations 1 to 4, e.g. "24:50:126:".
+                SettingsArray1 = New String() {"24", ":", Concentration1, ":", "126", ":"}
+                Dim transferMessage As String = SettingsArray1(0) & SettingsArray1(1) & SettingsArray1(2) & SettingsArray1(3) & SettingsArray1(4) & SettingsArray1(5)
+                SerialPort1.Write(transferMessage)
+                SerialPort1.DtrEnable = True
+                SerialPort1.RtsEnable = True
+
+                SettingsArray1 = New String() {"25", ":", Concentration2, ":", "126", ":"}
+                transferMessage = SettingsArray1(0) & SettingsArray1(1) & SettingsArray1(2) & SettingsArray1(3) & SettingsArray1(4) & SettingsArray1(5)
+                SerialPort1.Write(transferMessage)
+                SerialPort1.DtrEnable = True
+                SerialPort1.RtsEnable = True
+
+                SettingsArray1 = New String() {"26", ":", Concentration3, ":", "126", ":"}
+                transferMessage = SettingsArray1(0) & SettingsArray1(1) & SettingsArray1(2) & SettingsArray1(3) & SettingsArray1(4) & SettingsArray1(5)
+                SerialPort1.Write(transferMessage)
+                SerialPort1.DtrEnable = True
+                SerialPort1.RtsEnable = True
+
+                SettingsArray1 = New String() {"27", ":", Concentration4, ":", "126", ":"}
+                transferMessage = SettingsArray1(0) & SettingsArray1(1) & SettingsArray1(2) & SettingsArray1(3) & SettingsArray1(4) & SettingsArray1(5)
+                SerialPort1.Write(transferMessage)
+                SerialPort1.DtrEnable = True
+                SerialPort1.RtsEnable = True
+
+            Catch ex As Exception
+            End Try
+        End If
+    End Sub
+
+    Private Sub Update_ReadButtonLanguage()
+        ' Each Read Sample button shows the concentration of the sample to prepare, in the chosen
+        ' language, e.g. "Read Sample 1: 50 mg/l".
+        Dim readSampleText As String = "Read Sample "
+        If LanguagePointerII = 2 Then readSampleText = "Lese Probe "
+        If LanguagePointerII = 3 Then readSampleText = "Lire échantillon "
+        If LanguagePointerII = 4 Then readSampleText = "Leer muestra "
+        If LanguagePointerII = 5 Then readSampleText = "Leggere campione "
+        If LanguagePointerII = 6 Then readSampleText = "lees monster "
+        CMDreadSample1.Text = readSampleText & "1: " & Concentration1 & " " & UnitComplete
+        CMDreadSample2.Text = readSampleText & "2: " & Concentration2 & " " & UnitComplete
+        CMDreadSample3.Text = readSampleText & "3: " & Concentration3 & " " & UnitComplete
+        CMDreadSample4.Text = readSampleText & "4: " & Concentration4 & " " & UnitComplete
     End Sub
 
 End Class

@@ -297,7 +297,7 @@ Partial Public Class Form1
                 If CHBX2 = &H1 Then
                     CHBXmeasureTransmission.Checked = True
                 Else
-                    CHBXmeasureAU.Checked = False
+                    CHBXmeasureTransmission.Checked = False
                 End If
                 ' System Fail/Cleaning
                 ' ********************************************************************************

@@ -356,6 +356,329 @@ Partial Public Class Form1
         End If
     End Sub
 
+    Private Sub NUDdamp_ValueChanged(sender As Object, e As EventArgs) Handles NUDdamp.ValueChanged
+        If SerialPort1.IsOpen = True Then
+            ' The damping goes out as it is, e.g. "7:5:126:".
+            Damping = NUDdamp.Value
+            LBLDamp3.Text = Damping
+            Try
+                Dim MessageString As String 'message to send via bluetooth
+                SettingsArray1 = {"7", ":", Damping, ":", termination, ":"} 'set command, set data , set termination byte
+                MessageString = SettingsArray1(zero) & SettingsArray1(one) & SettingsArray1(two) & SettingsArray1(three) & SettingsArray1(four) & SettingsArray1(five) 'combines the data
+                SerialPort1.Write(MessageString)                                                                                          ' sending data to transmitter
+                SerialPort1.DtrEnable = True : SerialPort1.RtsEnable = True
+            Catch ex As Exception
+            End Try
+        End If
+        If Not SerialPort1.IsOpen Then                                   'sets backcolour of different labels to red when bluetooth connection is lost
+            LBLmeasuringResult1.BackColor = Color.Red
+            LBLmeasuringResult2AU.BackColor = Color.Red
+            LBLUnitDisplay.BackColor = Color.Red
+        End If
+        If SerialPort1.IsOpen Then
+            LBLmeasuringResult1.BackColor = Color.White
+            LBLmeasuringResult2AU.BackColor = Color.White
+            LBLUnitDisplay.BackColor = Color.White
+        End If
+    End Sub
+
+    Private Sub NUDoffset_ValueChanged(sender As Object, e As EventArgs) Handles NUDoffset.ValueChanged
+        If SerialPort1.IsOpen = True Then
+            ' The offset goes out in hundredths shifted by 50: 0.00 as 5000, -2.50 as 4750.
+            Dim offsetValue As Integer = (NUDoffset.Value + 50) * 100
+            Try
+                Dim MessageString As String 'message to send via bluetooth
+                SettingsArray1 = {"8", ":", offsetValue, ":", termination, ":"} 'set command, set data , set termination byte
+                MessageString = SettingsArray1(zero) & SettingsArray1(one) & SettingsArray1(two) & SettingsArray1(three) & SettingsArray1(four) & SettingsArray1(five) 'combines the data
+                SerialPort1.Write(MessageString)                                                                                          ' sending data to transmitter
+                SerialPort1.DtrEnable = True : SerialPort1.RtsEnable = True
+            Catch ex As Exception
+            End Try
+        End If
+        If Not SerialPort1.IsOpen Then                                   'sets backcolour of different labels to red when bluetooth connection is lost
+            LBLmeasuringResult1.BackColor = Color.Red
+            LBLmeasuringResult2AU.BackColor = Color.Red
+            LBLUnitDisplay.BackColor = Color.Red
+        End If
+        If SerialPort1.IsOpen Then
+            LBLmeasuringResult1.BackColor = Color.White
+            LBLmeasuringResult2AU.BackColor = Color.White
+            LBLUnitDisplay.BackColor = Color.White
+        End If
+    End Sub
+
+    Private Sub NUDgain_ValueChanged(sender As Object, e As EventArgs) Handles NUDgain.ValueChanged
+        If SerialPort1.IsOpen = True Then
+            ' The gain goes out in thousandths: 1.5 as 1500.
+            Dim gainValue As Integer = NUDgain.Value * 1000
+            Try
+                Dim MessageString As String 'message to send via bluetooth
+                SettingsArray1 = {"9", ":", gainValue, ":", termination, ":"} 'set command, set data , set termination byte
+                MessageString = SettingsArray1(zero) & SettingsArray1(one) & SettingsArray1(two) & SettingsArray1(three) & SettingsArray1(four) & SettingsArray1(five) 'combines the data
+                SerialPort1.Write(MessageString)                                                                                          ' sending data to transmitter
+                SerialPort1.DtrEnable = True : SerialPort1.RtsEnable = True
+            Catch ex As Exception
+            End Try
+        End If
+        If Not SerialPort1.IsOpen Then                                   'sets backcolour of different labels to red when bluetooth connection is lost
+            LBLmeasuringResult1.BackColor = Color.Red
+            LBLmeasuringResult2AU.BackColor = Color.Red
+            LBLUnitDisplay.BackColor = Color.Red
+        End If
+        If SerialPort1.IsOpen Then
+            LBLmeasuringResult1.BackColor = Color.White
+            LBLmeasuringResult2AU.BackColor = Color.White
+            LBLUnitDisplay.BackColor = Color.White
+        End If
+    End Sub
+
+    Private Sub NUDsetpoint_ValueChanged(sender As Object, e As EventArgs) Handles NUDsetpoint.ValueChanged
+        If SerialPort1.IsOpen = True Then
+            ' The setpoint goes out in tenths: 50.5 as 505.
+            Dim setpointValue As Integer = NUDsetpoint.Value * 10
+            LBLSetpt3.Text = NUDsetpoint.Value
+            Try
+                Dim MessageString As String 'message to send via bluetooth
+                SettingsArray1 = {"10", ":", setpointValue, ":", termination, ":"} 'set command, set data , set termination byte
+                MessageString = SettingsArray1(zero) & SettingsArray1(one) & SettingsArray1(two) & SettingsArray1(three) & SettingsArray1(four) & SettingsArray1(five) 'combines the data
+                SerialPort1.Write(MessageString)                                                                                          ' sending data to transmitter
+                SerialPort1.DtrEnable = True : SerialPort1.RtsEnable = True
+            Catch ex As Exception
+            End Try
+        End If
+        If Not SerialPort1.IsOpen Then                                   'sets backcolour of different labels to red when bluetooth connection is lost
+            LBLmeasuringResult1.BackColor = Color.Red
+            LBLmeasuringResult2AU.BackColor = Color.Red
+            LBLUnitDisplay.BackColor = Color.Red
+        End If
+        If SerialPort1.IsOpen Then
+            LBLmeasuringResult1.BackColor = Color.White
+            LBLmeasuringResult2AU.BackColor = Color.White
+            LBLUnitDisplay.BackColor = Color.White
+        End If
+    End Sub
+
+    Private Sub NUDhysterese_ValueChanged(sender As Object, e As EventArgs) Handles NUDhysterese.ValueChanged
+        If SerialPort1.IsOpen = True Then
+            ' The hysterese goes out in hundredths: 2.5 as 250.
+            Dim hystereseValue As Integer = NUDhysterese.Value * 100
+            LBLHyst3.Text = NUDhysterese.Value
+            Try
+                Dim MessageString As String 'message to send via bluetooth
+                SettingsArray1 = {"11", ":", hystereseValue, ":", termination, ":"} 'set command, set data , set termination byte
+                MessageString = SettingsArray1(zero) & SettingsArray1(one) & SettingsArray1(two) & SettingsArray1(three) & SettingsArray1(four) & SettingsArray1(five) 'combines the data
+                SerialPort1.Write(MessageString)                                                                                          ' sending data to transmitter
+                SerialPort1.DtrEnable = True : SerialPort1.RtsEnable = True
+            Catch ex As Exception
+            End Try
+        End If
+        If Not SerialPort1.IsOpen Then                                   'sets backcolour of different labels to red when bluetooth connection is lost
+            LBLmeasuringResult1.BackColor = Color.Red
+            LBLmeasuringResult2AU.BackColor = Color.Red
+            LBLUnitDisplay.BackColor = Color.Red
+        End If
+        If SerialPort1.IsOpen Then
+            LBLmeasuringResult1.BackColor = Color.White
+            LBLmeasuringResult2AU.BackColor = Color.White
+            LBLUnitDisplay.BackColor = Color.White
+        End If
+    End Sub
+
+    Private Sub NUDsample1_ValueChanged(sender As Object, e As EventArgs) Handles NUDsample1.ValueChanged
+        If SerialPort1.IsOpen = True Then
+            ' Sample 1 goes out in thousandths of an AU: 0.734 as 734.
+            Dim sampleValue As Integer = NUDsample1.Value * 1000
+            Try
+                Dim MessageString As String 'message to send via bluetooth
+                SettingsArray1 = {"12", ":", sampleValue, ":", termination, ":"} 'set command, set data , set termination byte
+                MessageString = SettingsArray1(zero) & SettingsArray1(one) & SettingsArray1(two) & SettingsArray1(three) & SettingsArray1(four) & SettingsArray1(five) 'combines the data
+                SerialPort1.Write(MessageString)                                                                                          ' sending data to transmitter
+                SerialPort1.DtrEnable = True : SerialPort1.RtsEnable = True
+            Catch ex As Exception
+            End Try
+        End If
+        If Not SerialPort1.IsOpen Then                                   'sets backcolour of different labels to red when bluetooth connection is lost
+            LBLmeasuringResult1.BackColor = Color.Red
+            LBLmeasuringResult2AU.BackColor = Color.Red
+            LBLUnitDisplay.BackColor = Color.Red
+        End If
+        If SerialPort1.IsOpen Then
+            LBLmeasuringResult1.BackColor = Color.White
+            LBLmeasuringResult2AU.BackColor = Color.White
+            LBLUnitDisplay.BackColor = Color.White
+        End If
+    End Sub
+
+    Private Sub NUDsample2_ValueChanged(sender As Object, e As EventArgs) Handles NUDsample2.ValueChanged
+        If SerialPort1.IsOpen = True Then
+            ' Sample 2 in thousandths of an AU, as sample 1.
+            Dim sampleValue As Integer = NUDsample2.Value * 1000
+            Try
+                Dim MessageString As String 'message to send via bluetooth
+                SettingsArray1 = {"13", ":", sampleValue, ":", termination, ":"} 'set command, set data , set termination byte
+                MessageString = SettingsArray1(zero) & SettingsArray1(one) & SettingsArray1(two) & SettingsArray1(three) & SettingsArray1(four) & SettingsArray1(five) 'combines the data
+                SerialPort1.Write(MessageString)                                                                                          ' sending data to transmitter
+                SerialPort1.DtrEnable = True : SerialPort1.RtsEnable = True
+            Catch ex As Exception
+            End Try
+        End If
+        If Not SerialPort1.IsOpen Then                                   'sets backcolour of different labels to red when bluetooth connection is lost
+            LBLmeasuringResult1.BackColor = Color.Red
+            LBLmeasuringResult2AU.BackColor = Color.Red
+            LBLUnitDisplay.BackColor = Color.Red
+        End If
+        If SerialPort1.IsOpen Then
+            LBLmeasuringResult1.BackColor = Color.White
+            LBLmeasuringResult2AU.BackColor = Color.White
+            LBLUnitDisplay.BackColor = Color.White
+        End If
+    End Sub
+
+    Private Sub NUDsample3_ValueChanged(sender As Object, e As EventArgs) Handles NUDsample3.ValueChanged
+        If SerialPort1.IsOpen = True Then
+            ' Sample 3 in thousandths of an AU, as sample 1.
+            Dim sampleValue As Integer = NUDsample3.Value * 1000
+            Try
+                Dim MessageString As String 'message to send via bluetooth
+                SettingsArray1 = {"14", ":", sampleValue, ":", termination, ":"} 'set command, set data , set termination byte
+                MessageString = SettingsArray1(zero) & SettingsArray1(one) & SettingsArray1(two) & SettingsArray1(three) & SettingsArray1(four) & SettingsArray1(five) 'combines the data
+                SerialPort1.Write(MessageString)                                                                                          ' sending data to transmitter
+                SerialPort1.DtrEnable = True : SerialPort1.RtsEnable = True
+            Catch ex As Exception
+            End Try
+        End If
+        If Not SerialPort1.IsOpen Then                                   'sets backcolour of different labels to red when bluetooth connection is lost
+            LBLmeasuringResult1.BackColor = Color.Red
+            LBLmeasuringResult2AU.BackColor = Color.Red
+            LBLUnitDisplay.BackColor = Color.Red
+        End If
+        If SerialPort1.IsOpen Then
+            LBLmeasuringResult1.BackColor = Color.White
+            LBLmeasuringResult2AU.BackColor = Color.White
+            LBLUnitDisplay.BackColor = Color.White
+        End If
+    End Sub
+
+    Private Sub NUDsample4_ValueChanged(sender As Object, e As EventArgs) Handles NUDsample4.ValueChanged
+        If SerialPort1.IsOpen = True Then
+            ' Sample 4 in thousandths of an AU, as sample 1.
+            Dim sampleValue As Integer = NUDsample4.Value * 1000
+            Try
+                Dim MessageString As String 'message to send via bluetooth
+                SettingsArray1 = {"15", ":", sampleValue, ":", termination, ":"} 'set command, set data , set termination byte
+                MessageString = SettingsArray1(zero) & SettingsArray1(one) & SettingsArray1(two) & SettingsArray1(three) & SettingsArray1(four) & SettingsArray1(five) 'combines the data
+                SerialPort1.Write(MessageString)                                                                                          ' sending data to transmitter
+                SerialPort1.DtrEnable = True : SerialPort1.RtsEnable = True
+            Catch ex As Exception
+            End Try
+        End If
+        If Not SerialPort1.IsOpen Then                                   'sets backcolour of different labels to red when bluetooth connection is lost
+            LBLmeasuringResult1.BackColor = Color.Red
+            LBLmeasuringResult2AU.BackColor = Color.Red
+            LBLUnitDisplay.BackColor = Color.Red
+        End If
+        If SerialPort1.IsOpen Then
+            LBLmeasuringResult1.BackColor = Color.White
+            LBLmeasuringResult2AU.BackColor = Color.White
+            LBLUnitDisplay.BackColor = Color.White
+        End If
+    End Sub
+
+    Private Sub NUDadjustMeasChSignal_ValueChanged(sender As Object, e As EventArgs) Handles NUDadjustMeasChSignal.ValueChanged
+        If SerialPort1.IsOpen = True Then
+            ' The gain of channel 1 goes out as it is, e.g. "16:128:126:".
+            Dim gainChannelValue As Integer = NUDadjustMeasChSignal.Value
+            Try
+                Dim MessageString As String 'message to send via bluetooth
+                SettingsArray1 = {"16", ":", gainChannelValue, ":", termination, ":"} 'set command, set data , set termination byte
+                MessageString = SettingsArray1(zero) & SettingsArray1(one) & SettingsArray1(two) & SettingsArray1(three) & SettingsArray1(four) & SettingsArray1(five) 'combines the data
+                SerialPort1.Write(MessageString)                                                                                          ' sending data to transmitter
+                SerialPort1.DtrEnable = True : SerialPort1.RtsEnable = True
+            Catch ex As Exception
+            End Try
+        End If
+        If Not SerialPort1.IsOpen Then                                   'sets backcolour of different labels to red when bluetooth connection is lost
+            LBLmeasuringResult1.BackColor = Color.Red
+            LBLmeasuringResult2AU.BackColor = Color.Red
+            LBLUnitDisplay.BackColor = Color.Red
+        End If
+        If SerialPort1.IsOpen Then
+            LBLmeasuringResult1.BackColor = Color.White
+            LBLmeasuringResult2AU.BackColor = Color.White
+            LBLUnitDisplay.BackColor = Color.White
+        End If
+    End Sub
+
+    Private Sub NUDadjustRefChSignal_ValueChanged(sender As Object, e As EventArgs) Handles NUDadjustRefChSignal.ValueChanged
+        If SerialPort1.IsOpen = True Then
+            ' The gain of channel 2 goes out as it is.
+            Dim gainChannelValue As Integer = NUDadjustRefChSignal.Value
+            Try
+                Dim MessageString As String 'message to send via bluetooth
+                SettingsArray1 = {"17", ":", gainChannelValue, ":", termination, ":"} 'set command, set data , set termination byte
+                MessageString = SettingsArray1(zero) & SettingsArray1(one) & SettingsArray1(two) & SettingsArray1(three) & SettingsArray1(four) & SettingsArray1(five) 'combines the data
+                SerialPort1.Write(MessageString)                                                                                          ' sending data to transmitter
+                SerialPort1.DtrEnable = True : SerialPort1.RtsEnable = True
+            Catch ex As Exception
+            End Try
+        End If
+        If Not SerialPort1.IsOpen Then                                   'sets backcolour of different labels to red when bluetooth connection is lost
+            LBLmeasuringResult1.BackColor = Color.Red
+            LBLmeasuringResult2AU.BackColor = Color.Red
+            LBLUnitDisplay.BackColor = Color.Red
+        End If
+        If SerialPort1.IsOpen Then
+            LBLmeasuringResult1.BackColor = Color.White
+            LBLmeasuringResult2AU.BackColor = Color.White
+            LBLUnitDisplay.BackColor = Color.White
+        End If
+    End Sub
+
+    Private Sub NUDlampVoltage_ValueChanged(sender As Object, e As EventArgs) Handles NUDlampVoltage.ValueChanged
+        If SerialPort1.IsOpen = True Then
+            ' The lamp / LED output goes out as it is, e.g. "18:2000:126:".
+            Dim lampValue As Integer = NUDlampVoltage.Value
+            Try
+                Dim MessageString As String 'message to send via bluetooth
+                SettingsArray1 = {"18", ":", lampValue, ":", termination, ":"} 'set command, set data , set termination byte
+                MessageString = SettingsArray1(zero) & SettingsArray1(one) & SettingsArray1(two) & SettingsArray1(three) & SettingsArray1(four) & SettingsArray1(five) 'combines the data
+                SerialPort1.Write(MessageString)                                                                                          ' sending data to transmitter
+                SerialPort1.DtrEnable = True : SerialPort1.RtsEnable = True
+            Catch ex As Exception
+            End Try
+        End If
+        If Not SerialPort1.IsOpen Then                                   'sets backcolour of different labels to red when bluetooth connection is lost
+            LBLmeasuringResult1.BackColor = Color.Red
+            LBLmeasuringResult2AU.BackColor = Color.Red
+            LBLUnitDisplay.BackColor = Color.Red
+        End If
+        If SerialPort1.IsOpen Then
+            LBLmeasuringResult1.BackColor = Color.White
+            LBLmeasuringResult2AU.BackColor = Color.White
+            LBLUnitDisplay.BackColor = Color.White
+        End If
+    End Sub
+
+    Private Sub CMDreadSample1_Click(sender As Object, e As EventArgs) Handles CMDreadSample1.Click
+        ' The current raw reading in AU becomes sample 1; NUDsample1 sends it on.
+        NUDsample1.Value = ReceivedRawMeasuringValue
+    End Sub
+
+    Private Sub CMDreadSample2_Click(sender As Object, e As EventArgs) Handles CMDreadSample2.Click
+        ' The current raw reading in AU becomes sample 2; NUDsample2 sends it on.
+        NUDsample2.Value = ReceivedRawMeasuringValue
+    End Sub
+
+    Private Sub CMDreadSample3_Click(sender As Object, e As EventArgs) Handles CMDreadSample3.Click
+        ' The current raw reading in AU becomes sample 3; NUDsample3 sends it on.
+        NUDsample3.Value = ReceivedRawMeasuringValue
+    End Sub
+
+    Private Sub CMDreadSample4_Click(sender As Object, e As EventArgs) Handles CMDreadSample4.Click
+        ' The current raw reading in AU becomes sample 4; NUDsample4 sends it on.
+        NUDsample4.Value = ReceivedRawMeasuringValue
+    End Sub
+
 #End Region
 
 #Region "Menu"
@@ -474,6 +797,18 @@ Partial Public Class Form1
         ChBX_AOtest.Checked = False                'A0 current calibration buttons set to unchecked to disable the button state in other menus
         CBXsetAO_4mA.Checked = False
         CBXsetAO_20mA.Checked = False
+    End Sub
+
+    Private Sub CMDfactoryAccess_Click(sender As Object, e As EventArgs) Handles CMDfactoryAccess.Click
+        ' The access code from the transmitter's manual shows the expert menus; any other entry
+        ' leaves them hidden and clears the box.
+        Passwort = TBXfactoryAccessCode.Text
+        If Passwort = AccessCode Then
+            CMDcalMenu.Show()
+            CMDhardwareSettings.Show()
+        Else
+            TBXfactoryAccessCode.Clear()
+        End If
     End Sub
 
     Private Sub CMDcalMenu_Click(sender As Object, e As EventArgs) Handles CMDcalMenu.Click

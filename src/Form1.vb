@@ -16,6 +16,15 @@ Partial Public Class Form1
     ''' </summary>
     Dim CalibrationPointer As Integer               'OK
 
+    ' Array indexes and values of the frames, and 126, the byte that ends each frame.
+    Const zero As Byte = 0
+    Const one As Byte = 1
+    Const two As Byte = 2
+    Const three As Byte = 3
+    Const four As Byte = 4
+    Const five As Byte = 5
+    Const termination As Byte = 126
+
     '**************************************************************************************SetupParameters**************************************************************************************************
     Dim MaximumRange As Decimal                     'OK
     Dim Range As Decimal                            'OK
@@ -100,6 +109,8 @@ Partial Public Class Form1
     Dim LanguagePointerII As Byte
 
     Dim Passwort As String                          'OK
+    ' The access code to the expert menus, as the transmitter's manual gives it.
+    Const AccessCode As String = "7319"
 
     Dim Unit1 As Byte                               'OK
     Dim Unit2 As Byte
