@@ -19,6 +19,7 @@ Public Class TransmitterLink
 
     ' Makes the link, opens the main window in the language and connects it to the link.
     Public Sub New(Optional language As Integer = 1)
+        RemoveLinks()
         Socat = Process.Start("socat", "pty,raw,echo=0,link=" & PortName & " pty,raw,echo=0,link=" & TransmitterEnd)
         Assert.True(WaitFor(Function() File.Exists(PortName) AndAlso File.Exists(TransmitterEnd)))
         Dim reader As New FileStream(TransmitterEnd, FileMode.Open, FileAccess.Read, FileShare.ReadWrite, 1)
@@ -140,6 +141,12 @@ Public Class TransmitterLink
         Form.Dispose()
         Socat.Kill()
         Socat.WaitForExit()
+        RemoveLinks()
+    End Sub
+
+    Private Sub RemoveLinks()
+        File.Delete(PortName)
+        File.Delete(TransmitterEnd)
     End Sub
 
 End Class
