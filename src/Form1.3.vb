@@ -1030,7 +1030,7 @@ les flèches ou par saisie directe au clavier."
         End If ' end choose language 3
 
 
-        ' Language 4 block. LBLmeasuringValue gets the English caption here.
+        ' Language 4 block.
         If Start.LanguagePointer = 4 Then
             LBLselectComPort.Text = "Seleccione puerto de com"
             CMDConnect.Text = "Conectar"
@@ -1045,7 +1045,7 @@ les flèches ou par saisie directe au clavier."
             LBLhysterese.Text = "Histéresis de relé"
             CMDaccessMesuringScreen.Text = "Pantalla de medición"
             LBLlampVoltage.Text = "Intensidad de Lámpara / LED"
-            LBLmeasuringValue.Text = "Measuring Values"
+            LBLmeasuringValue.Text = "Valores de medición"
             LBLadjustMeasSignal.Text = "Ajustar la señal canal 1"
             LBLadjustRefSignal.Text = "Ajustar la señal canal 2"
             CMDsystemSet.Text = "Leer muestra cero"

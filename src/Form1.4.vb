@@ -71,7 +71,9 @@ Partial Public Class Form1
             MessageBox.Show("Can Not open Comport, select active Comport first! " + ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             CMDConnect.Enabled = True
             CMDdisconnect.Enabled = False
-            CMDgetTransmitterSettings.Enabled = True
+            CMDgetTransmitterSettings.Enabled = False
+            CMDapplySettings.Enabled = False
+            Timer1.Enabled = False
             CBXcomport.Enabled = True
         End Try
 
@@ -80,6 +82,7 @@ Partial Public Class Form1
         GroupBox3.Hide()
         GroupBox4.Hide()
         MerkerButtonGetSetting = 0 'zurücksetzen Button Get Settings
+        RxPending.Clear() ' a frame cut off by the disconnect is dropped
 
         'Disconnect  from SerialPort
         Dim USBactionSelector As Byte = 1
@@ -109,10 +112,14 @@ Partial Public Class Form1
     End Sub
     '***********************************************************************************************
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
-        ' Mono never raises DataReceived, so the timer reads what the transmitter has sent.
-        If SerialPort1.IsOpen = True AndAlso SerialPort1.BytesToRead > 0 Then
-            SerialPort1_DataReceived(SerialPort1, Nothing)
-        End If
+        ' Mono never raises DataReceived, so the timer reads what the transmitter has sent. A link
+        ' that has dropped throws here, as the writes do, and is passed over.
+        Try
+            If SerialPort1.IsOpen = True AndAlso SerialPort1.BytesToRead > 0 Then
+                SerialPort1_DataReceived(SerialPort1, Nothing)
+            End If
+        Catch ex As Exception
+        End Try
     End Sub
     '***********************************************************************************************
     Private Sub SerialPort1_DataReceived(sender As Object, e As SerialDataReceivedEventArgs) Handles SerialPort1.DataReceived
@@ -121,13 +128,15 @@ Partial Public Class Form1
             Dim ByteCount As Integer
             If SerialPort1.IsOpen = True Then
 
-                ' Switches off the cross-thread check for the whole application, so the labels and
-                ' inputs below are written from the serial port's worker thread without Invoke.
-                Control.CheckForIllegalCrossThreadCalls = False
+                ' The port raises this event on its worker thread; the labels and inputs below are
+                ' written on the form's own thread.
+                If Me.InvokeRequired Then
+                    Me.BeginInvoke(New SerialDataReceivedEventHandler(AddressOf SerialPort1_DataReceived), sender, e)
+                    Exit Sub
+                End If
 
-                ' Only the bytes already buffered are read. A frame arriving in two pieces is
-                ' handled as two separate chunks, each parsed from its own first byte.
-                ByteCount = SerialPort1.BytesToRead
+                ' The bytes already buffered follow those of a frame that has come only in part.
+                ByteCount = RxPending.Count + SerialPort1.BytesToRead
                 Dim I As Integer
                 Dim receivedValueTotal As Decimal
 
@@ -137,9 +146,23 @@ Partial Public Class Form1
                 If ByteCount > 0 Then
                     ' Bytes are stored from index 1, so RxData(n) is the nth byte of the chunk and
                     ' index 0 stays unused.
-                    For I = 1 To ByteCount
+                    RxPending.CopyTo(RxData, 1)
+                    For I = RxPending.Count + 1 To ByteCount
                         RxData(I) = CByte(SerialPort1.ReadByte())
                     Next
+                    RxPending.Clear()
+
+                    ' A frame is parsed once its last byte is there: byte 62 of the settings frame
+                    ' (header 94), 11 of the calibration frame (35), 13 of a measurement frame (1).
+                    ' Until then its bytes wait for the rest. A piece ending in 129 does not wait,
+                    ' nor one that starts with no such header.
+                    Dim FrameLength As Integer = If(RxData(1) = 94, 62, If(RxData(1) = 35, 11, If(RxData(1) = 1, 13, 0)))
+                    If ByteCount < FrameLength AndAlso RxData(ByteCount) <> 129 Then
+                        For I = 1 To ByteCount
+                            RxPending.Add(RxData(I))
+                        Next
+                        Exit Sub
+                    End If
 
 
                     ' The first byte selects the frame type: 94 is the settings frame, 35 the

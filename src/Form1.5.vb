@@ -137,17 +137,19 @@ Partial Public Class Form1
             SaveFileDialog1.Filter = "ConfigFiles |*.txt"                           ' show purticular filetype *.txt
             SaveFileDialog1.FilterIndex = 1                                 ' index to 1
             SaveFileDialog1.FileName = ""                                   ' filename to ""
-            SaveFileDialog1.ShowDialog()                                    ' opens the windows save file selection to get the Filename
-            path = SaveFileDialog1.FileName                                 ' the path store the typed filename
+            If SaveFileDialog1.ShowDialog() = DialogResult.OK Then          ' opens the windows save file selection to get the Filename
+                path = SaveFileDialog1.FileName                             ' the path store the typed filename
 
-            ' False overwrites rather than appends, so each file holds exactly one settings
-            ' record.
-            My.Computer.FileSystem.WriteAllText(path, TBXsettings.Text, False) ' writes textBox which constain all the values to File
+                ' False overwrites rather than appends, so each file holds exactly one settings
+                ' record.
+                My.Computer.FileSystem.WriteAllText(path, TBXsettings.Text, False) ' writes textBox which constain all the values to File
+
+                MarkerDataSafed = 1 ' Marklers data Safed without any change
+            End If
         Catch ex As Exception
+            MsgBox("Cannot write file to disk. Original error: " & ex.Message)  ' shows error massage
         End Try
         TBXsettings.Clear()                 ' deletes the content of the TexBox
-
-        MarkerDataSafed = 1 ' Marklers data Safed without any change
 
     End Sub
 
@@ -176,9 +178,6 @@ Partial Public Class Form1
 
                 End If
 
-            Catch Exi As Exception
-                MsgBox("Cannot read file from disk. Original error: " & Exi.Message)     ' shows error massage
-            Finally
                 Dim openedStream As Stream = OpenFileDialog1.OpenFile()
                 If (openedStream IsNot Nothing) Then
                     openedStream.Close()       ' closes the FileStream
@@ -189,8 +188,8 @@ Partial Public Class Form1
                 ' extra field and shift every later index by one.
                 values = Split(TBXsettings.Text, ":")         ' splits the content of the File(TBXsetting.text) to multible variables located between the ":" char
                 ' The file must hold at least 36 fields in exactly the save order. A shorter file
-                ' makes the first missing index throw out of this Finally block. Any change to the
-                ' field order on one side must be mirrored on the other.
+                ' makes the first missing index throw, and the Catch below shows the error. Any
+                ' change to the field order on one side must be mirrored on the other.
                 NUDsetMaxRange.Value = values(0)                        ' sets the values to its places
                 TBXmeasuringUnit.Text = values(1)
                 NUDdamp.Value = values(2)
@@ -317,6 +316,8 @@ Partial Public Class Form1
                     TLPcleaningParameter.Hide()
                 End If
 
+            Catch Exi As Exception
+                MsgBox("Cannot read file from disk. Original error: " & Exi.Message)     ' shows error massage
             End Try
 
             Try

@@ -753,11 +753,11 @@ Partial Public Class Form1
                 MessageString = SettingsArray1(zero) & SettingsArray1(one) & SettingsArray1(two) & SettingsArray1(three) & SettingsArray1(four) & SettingsArray1(five) 'combines the data
                 SerialPort1.Write(MessageString)                                                                                          ' sending data to transmitter
                 SerialPort1.DtrEnable = True : SerialPort1.RtsEnable = True
+                ' Set only once 33 has gone out. FormClosing reads it and then closes without
+                ' asking.
+                MarkerDataTransfered = one
             Catch ex As Exception
             End Try
-            ' This is set after the Try whether or not a write threw. FormClosing reads it and
-            ' then closes without asking.
-            MarkerDataTransfered = one
         End If
         If Not SerialPort1.IsOpen Then                                   'sets backcolour of different labels to red when bluetooth connection is lost
             LBLmeasuringResult1.BackColor = Color.Red

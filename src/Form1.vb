@@ -128,6 +128,8 @@ Partial Public Class Form1
     Dim MeasChDarkCurrent As Integer                'OK
 
     Dim StopByte As Byte
+    ' The bytes of a received frame that has come only in part.
+    ReadOnly RxPending As New List(Of Byte)
 
 
     Dim CacheMaximumRange As Decimal

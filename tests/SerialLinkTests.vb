@@ -37,6 +37,14 @@ Public Class SerialLinkTests
             Assert.True(form.RDBcleaning.Checked)
             Assert.Equal({120D, 20D}, {form.NUDcleaningIntervall.Value, form.NUDcleaningDuration.Value})
             Assert.True(form.GroupBox3.Visible)
+
+            ' A frame that comes in two pieces, read apart, is read whole.
+            Dim frame = TransmitterLink.SettingsFrame()
+            frame(60) = 31
+            Dim pause = Stopwatch.StartNew()
+            link.SendFrame(frame.Take(30).ToArray(), Function() pause.ElapsedMilliseconds > 300)
+            link.SendFrame(frame.Skip(30).ToArray(), Function() form.NUDcleaningDelay.Value = 31)
+            Assert.Equal("", form.LBLmeasuringResult1.Text)
         End Using
     End Sub
 
@@ -163,22 +171,21 @@ Public Class SerialLinkTests
             form.CMDgetTransmitterSettings.PerformClick()
             form.CMDapplySettings.PerformClick()
             link.WaitForCommands("33:1:126:")
-            ' Were the exit question asked, this would answer it, and the test would fail.
-            Dim asked As Boolean = False
-            Dim watchdog As New Timer() With {.Interval = 1000}
-            AddHandler watchdog.Tick,
-                Sub()
-                    For Each question In Application.OpenForms.OfType(Of Form)().Where(Function(f) Not TypeOf f Is Form1).ToList()
-                        asked = True
-                        question.Close()
-                    Next
-                End Sub
-            watchdog.Start()
-            form.Close()
-            watchdog.Dispose()
-            Assert.False(asked)
+            Assert.Equal(0, TransmitterLink.MessagesShownBy(AddressOf form.Close))
             Assert.Equal("38:1:126:", link.WaitForCommands("38:1:126:"))
             Assert.True(form.IsDisposed)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ApplyThatFailsLeavesTheExitQuestion()
+        Using link As New TransmitterLink()
+            Dim form = link.Form
+            link.DropLink()
+            form.CMDapplySettings.PerformClick()
+            ' The question is clicked away, so the window stays open.
+            Assert.Equal(1, TransmitterLink.MessagesShownBy(AddressOf form.Close))
+            Assert.False(form.IsDisposed)
         End Using
     End Sub
 

@@ -42,6 +42,9 @@ Public Class StartTests
             form.CMDgetTransmitterSettings.PerformClick()
             link.SendFrame(TransmitterLink.SettingsFrame(), Function() form.NUDcleaningDelay.Value = 30)
             form.RDBSingleWavelenght.Checked = True
+            ' A file that cannot be written is told of.
+            AnswerFileDialog(Path.Combine(Path.GetTempPath(), "no-such-folder", "settings.txt"))
+            Assert.Equal(1, TransmitterLink.MessagesShownBy(AddressOf form.CMDsafeToFile.PerformClick))
             AnswerFileDialog(file)
             form.CMDsafeToFile.PerformClick()
             Assert.True(IO.File.Exists(file))
@@ -65,6 +68,12 @@ Public Class StartTests
             Assert.Equal(160D, form.NUDsetMaxRange.Value)
             Assert.Equal(80D, form.NUDsetRange.Value)
             Assert.Equal("Ref. Signal Reference Ch.: 3900", form.LBLrefSignalRefsCh.Text)
+
+            ' So is a file that holds no settings, and the controls keep theirs.
+            IO.File.WriteAllText(file, "")
+            AnswerFileDialog(file)
+            Assert.Equal(1, TransmitterLink.MessagesShownBy(AddressOf form.CMDreadFromFile.PerformClick))
+            Assert.Equal(7D, form.NUDdamp.Value)
         End Using
     End Sub
 

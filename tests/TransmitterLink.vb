@@ -105,6 +105,30 @@ Public Class TransmitterLink
         Form.CMDfactoryAccess.PerformClick()
     End Sub
 
+    ' Ends the link as a pulled cable does: the program's writes then fail.
+    Public Sub DropLink()
+        Socat.Kill()
+        Socat.WaitForExit()
+    End Sub
+
+    ' Runs the action and clicks away each message or question that it shows, as a person does;
+    ' tells how many there were. File dialogs are left to the test.
+    Public Shared Function MessagesShownBy(action As Action) As Integer
+        Dim shown As New HashSet(Of Form)
+        Dim watchdog As New System.Windows.Forms.Timer() With {.Interval = 300}
+        AddHandler watchdog.Tick,
+            Sub()
+                For Each message In Application.OpenForms.OfType(Of Form)().Where(Function(f) Not TypeOf f Is Form1 AndAlso Not f.Controls.OfType(Of ComboBox)().Any()).ToList()
+                    shown.Add(message)
+                    message.Close()
+                Next
+            End Sub
+        watchdog.Start()
+        action()
+        watchdog.Dispose()
+        Return shown.Count
+    End Function
+
     ' Values low-order byte first, two bytes each.
     Public Shared Function LowHigh(ParamArray values As Integer()) As Byte()
         Return values.SelectMany(Function(value) {CByte(value And 255), CByte(value >> 8)}).ToArray()
@@ -139,8 +163,7 @@ Public Class TransmitterLink
 
     Public Sub Dispose() Implements IDisposable.Dispose
         Form.Dispose()
-        Socat.Kill()
-        Socat.WaitForExit()
+        If Not Socat.HasExited Then DropLink()
         RemoveLinks()
     End Sub
 
