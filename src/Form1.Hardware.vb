@@ -1,8 +1,6 @@
 Imports System.ComponentModel
 
 Partial Public Class Form1
-    Inherits System.Windows.Forms.Form
-
     'Форма переопределяет dispose для очистки списка компонентов.
     <System.Diagnostics.DebuggerNonUserCode()>
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)

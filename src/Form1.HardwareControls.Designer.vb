@@ -1,6 +1,4 @@
 Partial Class Form1
-    Inherits System.Windows.Forms.Form
-
     Friend WithEvents TLP8 As System.Windows.Forms.TableLayoutPanel
     Friend WithEvents RDBcleaning As System.Windows.Forms.RadioButton
     Friend WithEvents RDBSysFail As System.Windows.Forms.RadioButton

@@ -2,8 +2,6 @@ Imports System.IO.Ports
 Imports System.IO
 
 Partial Public Class Form1
-    Inherits System.Windows.Forms.Form
-
     ''' <summary>
     ''' Runs once when the form opens. It hides the expert and service controls, fills every caption
     ''' and tooltip string for the language in Start.LanguagePointer, registers the tooltips, and

@@ -1,6 +1,4 @@
 Partial Class Form1
-    Inherits System.Windows.Forms.Form
-
     Friend WithEvents CHBXmeasureAU As CheckBox
     Friend WithEvents TableLayoutPanel4 As TableLayoutPanel
     Friend WithEvents RDB_AOonError2mA As RadioButton

@@ -1,8 +1,6 @@
 Imports System.Convert
 Imports System.IO.Ports
 Partial Public Class Form1
-    Inherits System.Windows.Forms.Form
-
     ''***********************************************
     '' Einlesen und CB befüllen der Comports
     Private Sub ComPorts_Load(sender As Object, e As EventArgs) Handles MyBase.Load

@@ -1,8 +1,6 @@
 Imports System.IO.Ports
 
 Partial Public Class Form1
-    Inherits System.Windows.Forms.Form
-
 #Region "CheckedChange"
 
     Private Sub CHBXmeasureTransmission_CheckedChanged(sender As Object, e As EventArgs) Handles CHBXmeasureTransmission.CheckedChanged

@@ -1,6 +1,4 @@
 Partial Class Form1
-    Inherits System.Windows.Forms.Form
-
     Friend WithEvents LBLselectComPort As Label
     Friend WithEvents CBXcomport As ComboBox
     Friend WithEvents CMDConnect As Button

@@ -5,8 +5,6 @@ Imports System.IO
 Imports System.ComponentModel
 
 Partial Public Class Form1
-    Inherits Form
-
     ''' <summary>
     ''' Collects all settings into one colon-separated line in TBXsettings and writes it to the
     ''' chosen file. TBXsettings serves only as a buffer and is emptied afterwards.
