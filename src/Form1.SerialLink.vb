@@ -176,7 +176,7 @@ Partial Public Class Form1
                             receivedValueTotal = BitConverter.ToInt32(RxData, 2)
                             ReceivedMeasuringValueII = receivedValueTotal 'Messwerte als Speicher
 
-                            LBLmeasuringResult1.Text = CDec(receivedValueTotal / 100)
+                            LBLmeasuringResult1.Text = receivedValueTotal / 100
 
                             ' AUselector comes from the last settings frame: 0 shows the unit
                             ' text, 1 AU, 2 percent.
@@ -193,20 +193,20 @@ Partial Public Class Form1
                                 LBLunit3.Text = "%"
                             End If
 
-                            Setpoint = CDec(NUDsetpoint.Value)
-                            Hysterese = CDec(NUDhysterese.Value)
+                            Setpoint = NUDsetpoint.Value
+                            Hysterese = NUDhysterese.Value
 
                             ' The alarm switches with hysteresis against the setpoint and band
                             ' entered in the form. With setpoint 50 and hysteresis 2 it goes off
                             ' below 48 and on above 52. Between 48 and 52 the previous state
                             ' stays.
-                            If CDec(receivedValueTotal / 100) < (Setpoint - Hysterese) Then
+                            If receivedValueTotal / 100 < (Setpoint - Hysterese) Then
                                 LBLalarmStatus.Text = LBLalarmStatus_OffText
                                 LBLalarmStatus.BackColor = Color.Green
                                 LBLalarmStatus.ForeColor = Color.White
                             End If
 
-                            If CDec(receivedValueTotal / 100) > (Setpoint + Hysterese) Then
+                            If receivedValueTotal / 100 > (Setpoint + Hysterese) Then
                                 LBLalarmStatus.Text = LBLalarmStatus_OnText
                                 LBLalarmStatus.BackColor = Color.Yellow
                                 LBLalarmStatus.ForeColor = Color.Black
@@ -217,8 +217,8 @@ Partial Public Class Form1
                             ' In the measurement frame the byte held in the ...HighByte variable
                             ' is the low-order byte: value = 256 * RxData(7) + RxData(6). Example:
                             ' E8, 03 gives 1000, shown as 1 after the division by 1000.
-                            ReceivedRawMeasuringValue = CDec((256 * ReceivedRawMeasuringValueLowByte) Or ReceivedRawMeasuringValueHighByte)
-                            ReceivedRawMeasuringValue = CDec(ReceivedRawMeasuringValue / 1000)
+                            ReceivedRawMeasuringValue = (256 * ReceivedRawMeasuringValueLowByte) Or ReceivedRawMeasuringValueHighByte
+                            ReceivedRawMeasuringValue = ReceivedRawMeasuringValue / 1000
 
                             ' Modes 1 and 2 show the raw value in AU, mode 3 without a unit.
                             If MeasuringMode < 3 Then
@@ -229,31 +229,31 @@ Partial Public Class Form1
                                 LBLrawReadingDisplay.Text = ReceivedRawMeasuringValue
                             End If
 
-                            LBLmeasuringResult2AU.Text = CDec(receivedValueTotal / 100)
+                            LBLmeasuringResult2AU.Text = receivedValueTotal / 100
 
                             ReceivedRawRefChSignalHighByte = RxData(10)
                             ReceivedRawRefChSignalLowByte = RxData(11)
-                            ReceivedRawRefChSignal = CDec((256 * ReceivedRawRefChSignalLowByte) Or ReceivedRawRefChSignalHighByte)
+                            ReceivedRawRefChSignal = (256 * ReceivedRawRefChSignalLowByte) Or ReceivedRawRefChSignalHighByte
                             LBLsignalCh2.Text = "Signal CH2: " & ReceivedRawRefChSignal
                             LBLch2Signal.Text = "Signal CH2: " & ReceivedRawRefChSignal
 
                             ReceivedRawMeasChSignalHighByte = RxData(8)
                             ReceivedRawMeasChSignalLowByte = RxData(9)
-                            ReceivedRawMeasChSignal = CDec((256 * ReceivedRawMeasChSignalLowByte) Or ReceivedRawMeasChSignalHighByte)
+                            ReceivedRawMeasChSignal = (256 * ReceivedRawMeasChSignalLowByte) Or ReceivedRawMeasChSignalHighByte
                             LBLsignalCh1.Text = "Signal Ch1: " & ReceivedRawMeasChSignal
                             LBLch1Signal.Text = "Signal Ch1: " & ReceivedRawMeasChSignal
 
                             ReceivedLampVoltageHighByte = RxData(12)
                             ReceivedLampVoltageLowByte = RxData(13)
-                            ReceivedLampVoltage = CDec((256 * ReceivedLampVoltageLowByte) Or ReceivedLampVoltageHighByte)
+                            ReceivedLampVoltage = (256 * ReceivedLampVoltageLowByte) Or ReceivedLampVoltageHighByte
                             ' Lamp output in hundredths: 1200 shows as 12.
-                            LBLlampVoltage1.Text = "Lamp output: " & CDec(ReceivedLampVoltage / 100)
+                            LBLlampVoltage1.Text = "Lamp output: " & ReceivedLampVoltage / 100
 
                             ' In single wavelength mode the measuring channel is forced to 5,
                             ' above the fail limit, so only the reference channel can raise a
                             ' fault. The labels above still show the received value.
                             If MeasuringMode = 1 Then
-                                ReceivedRawMeasChSignal = CDec(5)
+                                ReceivedRawMeasChSignal = 5
                             End If
                             ' A channel signal below 4 counts as a system fault.
                             If ReceivedRawRefChSignal < 4 Or ReceivedRawMeasChSignal < 4 Then
@@ -307,9 +307,9 @@ Partial Public Class Form1
 
                                 MaxRangeInAUhighByte = RxData(11)
                                 MaxRangeInAUlowByte = RxData(10)
-                                MaxRangeInAU = CDec((256 * MaxRangeInAUlowByte) Or MaxRangeInAUhighByte)
+                                MaxRangeInAU = (256 * MaxRangeInAUlowByte) Or MaxRangeInAUhighByte
                                 ' Thousandths: 2500 gives 2.5.
-                                MaxRangeInAU = CDec(MaxRangeInAU / 1000)
+                                MaxRangeInAU = MaxRangeInAU / 1000
                                 LBLmaxRangeAU.Text = MaxRangeInAU
                                 RxData(1) = 0
                             End If
@@ -337,47 +337,47 @@ Partial Public Class Form1
                             ' A Value outside a control's Minimum..Maximum throws. The outer Catch
                             ' then drops every field after it, so the order of these assignments
                             ' decides what still gets shown.
-                            NUDdamp.Value = CInt(Damping)
+                            NUDdamp.Value = Damping
                             LBLDamp3.Text = Damping
 
                             OffsetHighByte = RxData(9)
                             OffsetLowByte = RxData(10)
                             ' Settings values are low-order byte first, like the measurement
                             ' frame: 256 * RxData(10) + RxData(9).
-                            Offset = CDec((256 * OffsetLowByte) Or OffsetHighByte)
+                            Offset = (256 * OffsetLowByte) Or OffsetHighByte
                             ' The offset comes in hundredths shifted by 50: raw 5000 gives 0.00,
                             ' raw 4750 gives -2.50.
-                            Offset = CDec(CDec(Offset / 100) - 50.0)
+                            Offset = CDec(Offset / 100 - 50.0)
                             NUDoffset.Value = Offset
 
                             GainHighByte = RxData(11)
                             GainLowByte = RxData(12)
-                            Gain = CDec((256 * GainLowByte) Or GainHighByte)
+                            Gain = (256 * GainLowByte) Or GainHighByte
                             ' Gain in thousandths: 1500 gives 1.5.
-                            Gain = CDec(Gain / 1000)
+                            Gain = Gain / 1000
                             NUDgain.Value = Gain
 
                             SetpointHighByte = RxData(13)
                             SetpointLowByte = RxData(14)
-                            Setpoint = CDec((256 * SetpointLowByte) Or SetpointHighByte)
+                            Setpoint = (256 * SetpointLowByte) Or SetpointHighByte
                             ' Setpoint in tenths: 505 gives 50.5.
-                            Setpoint = CDec(Setpoint / 10)
+                            Setpoint = Setpoint / 10
                             LBLSetpt3.Text = Setpoint
                             NUDsetpoint.Value = Setpoint
 
                             HystereseHighByte = RxData(15)
                             HystereseLowByte = RxData(16)
-                            Hysterese = CDec((256 * HystereseLowByte) Or HystereseHighByte)
+                            Hysterese = (256 * HystereseLowByte) Or HystereseHighByte
                             ' Hysteresis in hundredths: 250 gives 2.5.
-                            Hysterese = CDec(Hysterese / 100)
+                            Hysterese = Hysterese / 100
                             LBLHyst3.Text = Hysterese
                             NUDhysterese.Value = Hysterese
 
                             MaximumRangeHighByte = RxData(17)
                             MaximumRangeLowByte = RxData(18)
-                            MaximumRange = CDec((256 * MaximumRangeLowByte) Or MaximumRangeHighByte)
+                            MaximumRange = (256 * MaximumRangeLowByte) Or MaximumRangeHighByte
                             ' Maximum range in tenths: 1000 gives 100.
-                            MaximumRange = CDec(MaximumRange / 10)
+                            MaximumRange = MaximumRange / 10
                             ' This raises NUDsetMaxRange.ValueChanged when the value changes,
                             ' which clamps it to 5..4000 and sends it back to the device as
                             ' command 6.
@@ -385,26 +385,26 @@ Partial Public Class Form1
 
                             Sample1HighByte = RxData(19)
                             Sample1LowByte = RxData(20)
-                            Sample1 = CDec((256 * Sample1LowByte) Or Sample1HighByte)
-                            Sample1 = CDec(Sample1 / 1000)
+                            Sample1 = (256 * Sample1LowByte) Or Sample1HighByte
+                            Sample1 = Sample1 / 1000
                             NUDsample1.Value = Sample1
 
                             Sample2HighByte = RxData(21)
                             Sample2LowByte = RxData(22)
-                            Sample2 = CDec((256 * Sample2LowByte) Or Sample2HighByte)
-                            Sample2 = CDec(Sample2 / 1000)
+                            Sample2 = (256 * Sample2LowByte) Or Sample2HighByte
+                            Sample2 = Sample2 / 1000
                             NUDsample2.Value = Sample2
 
                             Sample3HighByte = RxData(23)
                             Sample3LowByte = RxData(24)
-                            Sample3 = CDec((256 * Sample3LowByte) Or Sample3HighByte)
-                            Sample3 = CDec(Sample3 / 1000)
+                            Sample3 = (256 * Sample3LowByte) Or Sample3HighByte
+                            Sample3 = Sample3 / 1000
                             NUDsample3.Value = Sample3
 
                             Sample4HighByte = RxData(25)
                             Sample4LowByte = RxData(26)
-                            Sample4 = CDec((256 * Sample4LowByte) Or Sample4HighByte)
-                            Sample4 = CDec(Sample4 / 1000)
+                            Sample4 = (256 * Sample4LowByte) Or Sample4HighByte
+                            Sample4 = Sample4 / 1000
                             NUDsample4.Value = Sample4
 
                             Concentration1HighByte = RxData(27)
@@ -451,20 +451,20 @@ Partial Public Class Form1
                             End If
 
                             GainMeasChSignal = RxData(37)
-                            NUDadjustMeasChSignal.Value = CInt(GainMeasChSignal)
+                            NUDadjustMeasChSignal.Value = GainMeasChSignal
 
                             GainRefChSignal = RxData(38)
-                            NUDadjustRefChSignal.Value = CInt(GainRefChSignal)
+                            NUDadjustRefChSignal.Value = GainRefChSignal
 
                             GainLampVoltageHighByte = RxData(39)
                             GainLampVoltageLowByte = RxData(40)
                             GainLampVoltage = 256 * GainLampVoltageLowByte Or GainLampVoltageHighByte
-                            NUDlampVoltage.Value = CInt(GainLampVoltage)
+                            NUDlampVoltage.Value = GainLampVoltage
 
                             AOzero = RxData(41)
                             ' The analog output zero comes shifted by 127: raw 127 gives 0, raw
                             ' 100 gives -27.
-                            NUD_AOzero.Value = CInt(AOzero - 127)
+                            NUD_AOzero.Value = AOzero - 127
 
                             AOspanHighByte = RxData(42)
                             AOspanLowByte = RxData(43)
@@ -515,16 +515,16 @@ Partial Public Class Form1
 
                             MaxRangeInAUhighByte = RxData(54)
                             MaxRangeInAUlowByte = RxData(55)
-                            MaxRangeInAU = CDec((256 * MaxRangeInAUlowByte) Or MaxRangeInAUhighByte)
-                            MaxRangeInAU = CDec(MaxRangeInAU / 1000)
+                            MaxRangeInAU = (256 * MaxRangeInAUlowByte) Or MaxRangeInAUhighByte
+                            MaxRangeInAU = MaxRangeInAU / 1000
                             LBLmaxRangeAU.Text = MaxRangeInAU
 
                             ' The range sits in bytes 2 and 3 but is decoded last, in tenths: 2500
                             ' shows as "0 - 250".
                             RangeHighByte = RxData(2)
                             RangeLowByte = RxData(3)
-                            Range = CDec((256 * RangeLowByte) Or RangeHighByte)
-                            Range = CDec(Range / 10)
+                            Range = (256 * RangeLowByte) Or RangeHighByte
+                            Range = Range / 10
                             LBLRange3.Text = "0 - " & Range
                             NUDsetRange.Value = Range
 
@@ -541,17 +541,17 @@ Partial Public Class Form1
                             CleaningIntervalHighByte = RxData(57)
                             CleaningIntervalLowByte = RxData(58)
                             CleaningInterval = 256 * CleaningIntervalLowByte Or CleaningIntervalHighByte
-                            NUDcleaningIntervall.Value = CInt(CleaningInterval)
+                            NUDcleaningIntervall.Value = CleaningInterval
 
                             CleaningDurationHighByte = RxData(59)
                             CleaningDurationLowByte = RxData(60)
                             CleaningDuration = 256 * CleaningDurationLowByte Or CleaningDurationHighByte
-                            NUDcleaningDuration.Value = CInt(CleaningDuration)
+                            NUDcleaningDuration.Value = CleaningDuration
 
                             CleaningDelayHighByte = RxData(61)
                             CleaningDelayLowByte = RxData(62)
                             CleaningDelay = 256 * CleaningDelayLowByte Or CleaningDelayHighByte
-                            NUDcleaningDelay.Value = CInt(CleaningDelay)
+                            NUDcleaningDelay.Value = CleaningDelay
 
                             RxData(1) = 0
 
@@ -689,7 +689,7 @@ Partial Public Class Form1
             NUDsetpoint.Maximum = MaximumRange
 
             ' The device takes the range in tenths: 123.4 becomes 1234.
-            MaximumRange = CDec(MaximumRange * 10)
+            MaximumRange = MaximumRange * 10
             Try
                 SettingsArray1 = New String() {"6", ":", MaximumRange, ":", "126", ":"}
                 Dim transferMessage As String = SettingsArray1(0) & SettingsArray1(1) & SettingsArray1(2) & SettingsArray1(3) & SettingsArray1(4) & SettingsArray1(5)
@@ -701,7 +701,7 @@ Partial Public Class Form1
             End Try
 
             ' Back to display units, because MaximumRange is a shared field.
-            MaximumRange = CDec(MaximumRange / 10)
+            MaximumRange = MaximumRange / 10
 
         End If
 

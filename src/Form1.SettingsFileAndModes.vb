@@ -628,7 +628,7 @@ Partial Public Class Form1
         If SerialPort1.IsOpen = True Then                                    ' if serial port is open
             ' maximum range set to min. 0.1AU
             ' in case of the max. range was less 0.1AU 0.1AU will be written to UPU4
-            If CDbl(MaximumRange) < 0.1 Then
+            If MaximumRange < 0.1 Then
                 ' Values below 0.1 are raised to 0.1, e.g. 0.05 becomes 0.1.
                 MaximumRange = 0.1
             End If
