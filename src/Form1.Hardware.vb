@@ -39,8 +39,8 @@ Partial Public Class Form1
             Try 'отправка значения уствки в слейва
                 ' Storing the Integer in the String array turns it into its decimal text, so the
                 ' frame carries digits, not a raw byte.
-                SettingsArray1 = {"40", ":", CleaningInterval, ":", "126", ":"}
-                Dim SerialData1 As String = SettingsArray1(0) + SettingsArray1(1) + SettingsArray1(2) + SettingsArray1(3) + SettingsArray1(4) + SettingsArray1(5)
+                SettingsArray1 = {"40", ":", CleaningInterval, ":", termination, ":"}
+                Dim SerialData1 As String = SettingsArray1(zero) + SettingsArray1(one) + SettingsArray1(two) + SettingsArray1(three) + SettingsArray1(four) + SettingsArray1(five)
                 SerialPort1.Write(SerialData1) 'отправляем данные в ком порт
                 ' DTR and RTS are raised after every write and stay raised; nothing here lowers
                 ' them.
@@ -70,8 +70,8 @@ Partial Public Class Form1
         If SerialPort1.IsOpen Then 'если порт открыт то отправляем данные в com порт
             CleaningDuration = Convert.ToInt32(NUDcleaningDuration.Value)
             Try 'отправка значения уствки в слейва
-                SettingsArray1 = {"41", ":", CleaningDuration, ":", "126", ":"}
-                Dim SerialData1 As String = SettingsArray1(0) + SettingsArray1(1) + SettingsArray1(2) + SettingsArray1(3) + SettingsArray1(4) + SettingsArray1(5)
+                SettingsArray1 = {"41", ":", CleaningDuration, ":", termination, ":"}
+                Dim SerialData1 As String = SettingsArray1(zero) + SettingsArray1(one) + SettingsArray1(two) + SettingsArray1(three) + SettingsArray1(four) + SettingsArray1(five)
                 SerialPort1.Write(SerialData1) 'отправляем данные в ком порт
                 SerialPort1.DtrEnable = True
                 SerialPort1.RtsEnable = True
@@ -98,8 +98,8 @@ Partial Public Class Form1
         If SerialPort1.IsOpen Then 'если порт открыт то отправляем данные в com порт
             CleaningDelay = Convert.ToInt32(NUDcleaningDelay.Value)
             Try 'отправка значения уствки в слейва
-                SettingsArray1 = {"42", ":", CleaningDelay, ":", "126", ":"}
-                Dim SerialData1 As String = SettingsArray1(0) + SettingsArray1(1) + SettingsArray1(2) + SettingsArray1(3) + SettingsArray1(4) + SettingsArray1(5)
+                SettingsArray1 = {"42", ":", CleaningDelay, ":", termination, ":"}
+                Dim SerialData1 As String = SettingsArray1(zero) + SettingsArray1(one) + SettingsArray1(two) + SettingsArray1(three) + SettingsArray1(four) + SettingsArray1(five)
                 SerialPort1.Write(SerialData1) 'отправляем данные в ком порт
                 SerialPort1.DtrEnable = True
                 SerialPort1.RtsEnable = True
@@ -140,8 +140,8 @@ Partial Public Class Form1
             ' Entering test mode sends "31:8:126:", leaving it sends "31:0:126:".
             If ChBX_AOtest.Checked = True Then AOcalPointer = 8 Else AOcalPointer = 0
             Try 'отправка значения уствки в слейва
-                SettingsArray1 = {"31", ":", AOcalPointer, ":", "126", ":"}
-                Dim SerialData1 As String = SettingsArray1(0) + SettingsArray1(1) + SettingsArray1(2) + SettingsArray1(3) + SettingsArray1(4) + SettingsArray1(5)
+                SettingsArray1 = {"31", ":", AOcalPointer, ":", termination, ":"}
+                Dim SerialData1 As String = SettingsArray1(zero) + SettingsArray1(one) + SettingsArray1(two) + SettingsArray1(three) + SettingsArray1(four) + SettingsArray1(five)
                 SerialPort1.Write(SerialData1) 'отправляем данные в ком порт
                 SerialPort1.DtrEnable = True
                 SerialPort1.RtsEnable = True
@@ -168,8 +168,8 @@ Partial Public Class Form1
         If SerialPort1.IsOpen Then 'если порт открыт то отправляем данные в com порт
             AOtestValue = Convert.ToInt32(NUD_AOtestValue.Value)
             Try 'отправка значения уствки в слейва
-                SettingsArray1 = {"43", ":", AOtestValue, ":", "126", ":"}
-                Dim SerialData1 As String = SettingsArray1(0) + SettingsArray1(1) + SettingsArray1(2) + SettingsArray1(3) + SettingsArray1(4) + SettingsArray1(5)
+                SettingsArray1 = {"43", ":", AOtestValue, ":", termination, ":"}
+                Dim SerialData1 As String = SettingsArray1(zero) + SettingsArray1(one) + SettingsArray1(two) + SettingsArray1(three) + SettingsArray1(four) + SettingsArray1(five)
                 SerialPort1.Write(SerialData1) 'отправляем данные в ком порт
                 SerialPort1.DtrEnable = True
                 SerialPort1.RtsEnable = True
@@ -199,8 +199,8 @@ Partial Public Class Form1
         If SerialPort1.IsOpen Then 'если порт открыт то отправляем данные в com порт
             Dim eraserValue As Byte = 1
             Try 'отправка значения уствки в слейва
-                SettingsArray1 = {"44", ":", eraserValue, ":", "126", ":"}
-                Dim SerialData1 As String = SettingsArray1(0) + SettingsArray1(1) + SettingsArray1(2) + SettingsArray1(3) + SettingsArray1(4) + SettingsArray1(5)
+                SettingsArray1 = {"44", ":", eraserValue, ":", termination, ":"}
+                Dim SerialData1 As String = SettingsArray1(zero) + SettingsArray1(one) + SettingsArray1(two) + SettingsArray1(three) + SettingsArray1(four) + SettingsArray1(five)
                 SerialPort1.Write(SerialData1) 'отправляем данные в ком порт
                 SerialPort1.DtrEnable = True
                 SerialPort1.RtsEnable = True
@@ -276,8 +276,8 @@ Partial Public Class Form1
             If ChBX_Rel_1_on.Checked = True Then ChBX_Rel_1_off.Checked = False : valueRelay1 = 1
             If ChBX_Rel_1_on.Checked = False Then valueRelay1 = 3
             Try 'отправка значения уствки в слейва
-                SettingsArray1 = {"45", ":", valueRelay1, ":", "126", ":"}
-                SerialData1 = SettingsArray1(0) + SettingsArray1(1) + SettingsArray1(2) + SettingsArray1(3) + SettingsArray1(4) + SettingsArray1(5)
+                SettingsArray1 = {"45", ":", valueRelay1, ":", termination, ":"}
+                SerialData1 = SettingsArray1(zero) + SettingsArray1(one) + SettingsArray1(two) + SettingsArray1(three) + SettingsArray1(four) + SettingsArray1(five)
                 SerialPort1.Write(SerialData1) 'отправляем данные в ком порт
                 SerialPort1.DtrEnable = True
                 SerialPort1.RtsEnable = True
@@ -307,8 +307,8 @@ Partial Public Class Form1
             If ChBX_Rel_1_off.Checked = True Then ChBX_Rel_1_on.Checked = False : valueRelay1 = 0
             If ChBX_Rel_1_off.Checked = False Then valueRelay1 = 3
             Try 'отправка значения уствки в слейва
-                SettingsArray1 = {"45", ":", valueRelay1, ":", "126", ":"}
-                SerialData1 = SettingsArray1(0) + SettingsArray1(1) + SettingsArray1(2) + SettingsArray1(3) + SettingsArray1(4) + SettingsArray1(5)
+                SettingsArray1 = {"45", ":", valueRelay1, ":", termination, ":"}
+                SerialData1 = SettingsArray1(zero) + SettingsArray1(one) + SettingsArray1(two) + SettingsArray1(three) + SettingsArray1(four) + SettingsArray1(five)
                 SerialPort1.Write(SerialData1) 'отправляем данные в ком порт
                 SerialPort1.DtrEnable = True
                 SerialPort1.RtsEnable = True
@@ -341,8 +341,8 @@ Partial Public Class Form1
             If ChBX_Rel_2_on.Checked = True Then ChBX_Rel_2_off.Checked = False : valueRelay1 = 1
             If ChBX_Rel_2_on.Checked = False Then valueRelay1 = 3
             Try 'отправка значения уствки в слейва
-                SettingsArray1 = {"46", ":", valueRelay1, ":", "126", ":"}
-                SerialData1 = SettingsArray1(0) + SettingsArray1(1) + SettingsArray1(2) + SettingsArray1(3) + SettingsArray1(4) + SettingsArray1(5)
+                SettingsArray1 = {"46", ":", valueRelay1, ":", termination, ":"}
+                SerialData1 = SettingsArray1(zero) + SettingsArray1(one) + SettingsArray1(two) + SettingsArray1(three) + SettingsArray1(four) + SettingsArray1(five)
                 SerialPort1.Write(SerialData1) 'отправляем данные в ком порт
                 SerialPort1.DtrEnable = True
                 SerialPort1.RtsEnable = True
@@ -372,8 +372,8 @@ Partial Public Class Form1
             If ChBX_Rel_2_off.Checked = True Then ChBX_Rel_2_on.Checked = False : valueRelay1 = 0
             If ChBX_Rel_2_off.Checked = False Then valueRelay1 = 3
             Try 'отправка значения уствки в слейва
-                SettingsArray1 = {"46", ":", valueRelay1, ":", "126", ":"}
-                SerialData1 = SettingsArray1(0) + SettingsArray1(1) + SettingsArray1(2) + SettingsArray1(3) + SettingsArray1(4) + SettingsArray1(5)
+                SettingsArray1 = {"46", ":", valueRelay1, ":", termination, ":"}
+                SerialData1 = SettingsArray1(zero) + SettingsArray1(one) + SettingsArray1(two) + SettingsArray1(three) + SettingsArray1(four) + SettingsArray1(five)
                 SerialPort1.Write(SerialData1) 'отправляем данные в ком порт
                 SerialPort1.DtrEnable = True
                 SerialPort1.RtsEnable = True

@@ -87,9 +87,9 @@ Partial Public Class Form1
         Try
             ' Each command goes out as ASCII text "<command>:<value>:126:". Command 38 with value
             ' 1 is sent before closing the port.
-            SettingsArray1 = New String() {"38", ":", USBactionSelector, ":", "126", ":"}
+            SettingsArray1 = New String() {"38", ":", USBactionSelector, ":", termination, ":"}
 
-            Dim USBsetingString As String = SettingsArray1(0) & SettingsArray1(1) & SettingsArray1(2) & SettingsArray1(3) & SettingsArray1(4) & SettingsArray1(5)
+            Dim USBsetingString As String = SettingsArray1(zero) & SettingsArray1(one) & SettingsArray1(two) & SettingsArray1(three) & SettingsArray1(four) & SettingsArray1(five)
             ' Errors are swallowed so disconnecting still completes when the write fails.
             SerialPort1.Write(USBsetingString)
             SerialPort1.DtrEnable = True
@@ -165,8 +165,8 @@ Partial Public Class Form1
 
                     ' The first byte selects the frame type: 94 is the settings frame, 35 the
                     ' calibration frame, anything else a measurement frame.
-                    If RxData(1) <> "94" Then
-                        If RxData(1) <> "35" Then 'measuring data 1 (Header)
+                    If RxData(1) <> 94 Then
+                        If RxData(1) <> 35 Then 'measuring data 1 (Header)
                             Dim dummy1 As Integer = RxData(2) 'empty
                             Dim dummy2 As Integer = RxData(3) 'empty
                             Dim dummy3 As Integer = RxData(4) 'empty
@@ -620,28 +620,28 @@ Partial Public Class Form1
                 Dim measurementUnit4 As Byte = CByte(Asc(Unit4))
 
                 'send USB package no1
-                SettingsArray1 = New String() {"1", ":", measurementUnit1, ":", "126", ":"}
+                SettingsArray1 = New String() {"1", ":", measurementUnit1, ":", termination, ":"}
                 ' Commands 1 to 4 carry one character code each as decimal text: 'm' goes out as
                 ' "1:109:126:".
-                TransferUnit = SettingsArray1(0) & SettingsArray1(1) & SettingsArray1(2) & SettingsArray1(3) & SettingsArray1(4) & SettingsArray1(5)
+                TransferUnit = SettingsArray1(zero) & SettingsArray1(one) & SettingsArray1(two) & SettingsArray1(three) & SettingsArray1(four) & SettingsArray1(five)
                 SerialPort1.Write(TransferUnit)
                 SerialPort1.DtrEnable = True
                 SerialPort1.RtsEnable = True
 
-                SettingsArray1 = New String() {"2", ":", measurementUnit2, ":", "126", ":"}
-                TransferUnit = SettingsArray1(0) & SettingsArray1(1) & SettingsArray1(2) & SettingsArray1(3) & SettingsArray1(4) & SettingsArray1(5)
+                SettingsArray1 = New String() {"2", ":", measurementUnit2, ":", termination, ":"}
+                TransferUnit = SettingsArray1(zero) & SettingsArray1(one) & SettingsArray1(two) & SettingsArray1(three) & SettingsArray1(four) & SettingsArray1(five)
                 SerialPort1.Write(TransferUnit)
                 SerialPort1.DtrEnable = True
                 SerialPort1.RtsEnable = True
 
-                SettingsArray1 = New String() {"3", ":", measurementUnit3, ":", "126", ":"}
-                TransferUnit = SettingsArray1(0) & SettingsArray1(1) & SettingsArray1(2) & SettingsArray1(3) & SettingsArray1(4) & SettingsArray1(5)
+                SettingsArray1 = New String() {"3", ":", measurementUnit3, ":", termination, ":"}
+                TransferUnit = SettingsArray1(zero) & SettingsArray1(one) & SettingsArray1(two) & SettingsArray1(three) & SettingsArray1(four) & SettingsArray1(five)
                 SerialPort1.Write(TransferUnit)
                 SerialPort1.DtrEnable = True
                 SerialPort1.RtsEnable = True
 
-                SettingsArray1 = New String() {"4", ":", measurementUnit4, ":", "126", ":"}
-                TransferUnit = SettingsArray1(0) & SettingsArray1(1) & SettingsArray1(2) & SettingsArray1(3) & SettingsArray1(4) & SettingsArray1(5)
+                SettingsArray1 = New String() {"4", ":", measurementUnit4, ":", termination, ":"}
+                TransferUnit = SettingsArray1(zero) & SettingsArray1(one) & SettingsArray1(two) & SettingsArray1(three) & SettingsArray1(four) & SettingsArray1(five)
                 SerialPort1.Write(TransferUnit)
                 SerialPort1.DtrEnable = True
                 SerialPort1.RtsEnable = True
@@ -691,8 +691,8 @@ Partial Public Class Form1
             ' The device takes the range in tenths: 123.4 becomes 1234.
             MaximumRange = MaximumRange * 10
             Try
-                SettingsArray1 = New String() {"6", ":", MaximumRange, ":", "126", ":"}
-                Dim transferMessage As String = SettingsArray1(0) & SettingsArray1(1) & SettingsArray1(2) & SettingsArray1(3) & SettingsArray1(4) & SettingsArray1(5)
+                SettingsArray1 = New String() {"6", ":", MaximumRange, ":", termination, ":"}
+                Dim transferMessage As String = SettingsArray1(zero) & SettingsArray1(one) & SettingsArray1(two) & SettingsArray1(three) & SettingsArray1(four) & SettingsArray1(five)
                 SerialPort1.Write(transferMessage)
                 SerialPort1.DtrEnable = True
                 SerialPort1.RtsEnable = True
@@ -729,26 +729,26 @@ Partial Public Class Form1
         If SerialPort1.IsOpen = True Then
             Try
                 ' Commands 24 to 27 carry concentrations 1 to 4, e.g. "24:50:126:".
-                SettingsArray1 = New String() {"24", ":", Concentration1, ":", "126", ":"}
-                Dim transferMessage As String = SettingsArray1(0) & SettingsArray1(1) & SettingsArray1(2) & SettingsArray1(3) & SettingsArray1(4) & SettingsArray1(5)
+                SettingsArray1 = New String() {"24", ":", Concentration1, ":", termination, ":"}
+                Dim transferMessage As String = SettingsArray1(zero) & SettingsArray1(one) & SettingsArray1(two) & SettingsArray1(three) & SettingsArray1(four) & SettingsArray1(five)
                 SerialPort1.Write(transferMessage)
                 SerialPort1.DtrEnable = True
                 SerialPort1.RtsEnable = True
 
-                SettingsArray1 = New String() {"25", ":", Concentration2, ":", "126", ":"}
-                transferMessage = SettingsArray1(0) & SettingsArray1(1) & SettingsArray1(2) & SettingsArray1(3) & SettingsArray1(4) & SettingsArray1(5)
+                SettingsArray1 = New String() {"25", ":", Concentration2, ":", termination, ":"}
+                transferMessage = SettingsArray1(zero) & SettingsArray1(one) & SettingsArray1(two) & SettingsArray1(three) & SettingsArray1(four) & SettingsArray1(five)
                 SerialPort1.Write(transferMessage)
                 SerialPort1.DtrEnable = True
                 SerialPort1.RtsEnable = True
 
-                SettingsArray1 = New String() {"26", ":", Concentration3, ":", "126", ":"}
-                transferMessage = SettingsArray1(0) & SettingsArray1(1) & SettingsArray1(2) & SettingsArray1(3) & SettingsArray1(4) & SettingsArray1(5)
+                SettingsArray1 = New String() {"26", ":", Concentration3, ":", termination, ":"}
+                transferMessage = SettingsArray1(zero) & SettingsArray1(one) & SettingsArray1(two) & SettingsArray1(three) & SettingsArray1(four) & SettingsArray1(five)
                 SerialPort1.Write(transferMessage)
                 SerialPort1.DtrEnable = True
                 SerialPort1.RtsEnable = True
 
-                SettingsArray1 = New String() {"27", ":", Concentration4, ":", "126", ":"}
-                transferMessage = SettingsArray1(0) & SettingsArray1(1) & SettingsArray1(2) & SettingsArray1(3) & SettingsArray1(4) & SettingsArray1(5)
+                SettingsArray1 = New String() {"27", ":", Concentration4, ":", termination, ":"}
+                transferMessage = SettingsArray1(zero) & SettingsArray1(one) & SettingsArray1(two) & SettingsArray1(three) & SettingsArray1(four) & SettingsArray1(five)
                 SerialPort1.Write(transferMessage)
                 SerialPort1.DtrEnable = True
                 SerialPort1.RtsEnable = True

@@ -323,10 +323,10 @@ Partial Public Class Form1
                 ' Writing serial port values max range and Unit (max. 18 bytes)
                 ' new unit is loaded via serial port
                 ' The AU value depands on the measuring unit selected in the Config file
-                SettingsArray1 = New String() {32, ":", MaxRangeInAU, ":", 126, ":"}     ' writes the visible component to the UPU4
+                SettingsArray1 = New String() {32, ":", MaxRangeInAU, ":", termination, ":"}     ' writes the visible component to the UPU4
                 ' Built as "32:<MaxRangeInAU>:126:", e.g. "32:2.5:126:". The decimal separator
                 ' follows the current culture.
-                Dim tempString1 As String = SettingsArray1(0) & SettingsArray1(1) & SettingsArray1(2) & SettingsArray1(3) & SettingsArray1(4) & SettingsArray1(5)
+                Dim tempString1 As String = SettingsArray1(zero) & SettingsArray1(one) & SettingsArray1(two) & SettingsArray1(three) & SettingsArray1(four) & SettingsArray1(five)
                 ' Write throws if the port is closed, and the empty Catch then also skips the
                 ' label update below. LBLmaxRangeAU only changes after a frame was sent.
                 SerialPort1.Write(tempString1)
@@ -371,8 +371,8 @@ Partial Public Class Form1
                 ' Frames are plain text of the form code:value:126:, with numbers written as
                 ' decimal digits. Code 29 carries the measuring mode, e.g. dual wavelength gives
                 ' "29:2:126:".
-                SettingsArray1 = New String() {29, ":", MeasuringMode, ":", 126, ":"}                      ' prepaire the Byte to Serial Port to be sent
-                Dim Writetempstring As String = SettingsArray1(0) & SettingsArray1(1) & SettingsArray1(2) & SettingsArray1(3) & SettingsArray1(4) & SettingsArray1(5)
+                SettingsArray1 = New String() {29, ":", MeasuringMode, ":", termination, ":"}                      ' prepaire the Byte to Serial Port to be sent
+                Dim Writetempstring As String = SettingsArray1(zero) & SettingsArray1(one) & SettingsArray1(two) & SettingsArray1(three) & SettingsArray1(four) & SettingsArray1(five)
                 SerialPort1.Write(Writetempstring)                                    ' writes the Byte to Serial port
                 SerialPort1.DtrEnable = True
                 SerialPort1.RtsEnable = True
@@ -422,8 +422,8 @@ Partial Public Class Form1
             End If
 
             Try
-                SettingsArray1 = New String() {29, ":", MeasuringMode, ":", 126, ":"}                      ' prepaire the Byte to Serial Port to be sent
-                Dim Writetempstring As String = SettingsArray1(0) & SettingsArray1(1) & SettingsArray1(2) & SettingsArray1(3) & SettingsArray1(4) & SettingsArray1(5)
+                SettingsArray1 = New String() {29, ":", MeasuringMode, ":", termination, ":"}                      ' prepaire the Byte to Serial Port to be sent
+                Dim Writetempstring As String = SettingsArray1(zero) & SettingsArray1(one) & SettingsArray1(two) & SettingsArray1(three) & SettingsArray1(four) & SettingsArray1(five)
                 SerialPort1.Write(Writetempstring)                                    ' writes the Byte to Serial port
                 SerialPort1.DtrEnable = True
                 SerialPort1.RtsEnable = True
@@ -478,8 +478,8 @@ Partial Public Class Form1
             End If
 
             Try
-                SettingsArray1 = New String() {29, ":", MeasuringMode, ":", 126, ":"}                      ' prepaire the Byte to Serial Port to be sent
-                Dim Writetempstring As String = SettingsArray1(0) & SettingsArray1(1) & SettingsArray1(2) & SettingsArray1(3) & SettingsArray1(4) & SettingsArray1(5)
+                SettingsArray1 = New String() {29, ":", MeasuringMode, ":", termination, ":"}                      ' prepaire the Byte to Serial Port to be sent
+                Dim Writetempstring As String = SettingsArray1(zero) & SettingsArray1(one) & SettingsArray1(two) & SettingsArray1(three) & SettingsArray1(four) & SettingsArray1(five)
                 SerialPort1.Write(Writetempstring)                                    ' writes the Byte to Serial port
                 SerialPort1.DtrEnable = True
                 SerialPort1.RtsEnable = True
@@ -521,8 +521,8 @@ Partial Public Class Form1
             ' Also reached when this button is unchecked. AOonError keeps its last value, and that
             ' value is sent again.
             Try
-                SettingsArray1 = New String() {22, ":", AOonError, ":", 126, ":"}                      ' prepaire the Byte to Serial Port to be sent
-                Dim Writetempstring As String = SettingsArray1(0) & SettingsArray1(1) & SettingsArray1(2) & SettingsArray1(3) & SettingsArray1(4) & SettingsArray1(5)
+                SettingsArray1 = New String() {22, ":", AOonError, ":", termination, ":"}                      ' prepaire the Byte to Serial Port to be sent
+                Dim Writetempstring As String = SettingsArray1(zero) & SettingsArray1(one) & SettingsArray1(two) & SettingsArray1(three) & SettingsArray1(four) & SettingsArray1(five)
                 SerialPort1.Write(Writetempstring)                                    ' writes the Byte to Serial port
                 SerialPort1.DtrEnable = True
                 SerialPort1.RtsEnable = True
@@ -557,8 +557,8 @@ Partial Public Class Form1
             End If
 
             Try
-                SettingsArray1 = New String() {22, ":", AOonError, ":", 126, ":"}                      ' prepaire the Byte to Serial Port to be sent
-                Dim Writetempstring As String = SettingsArray1(0) & SettingsArray1(1) & SettingsArray1(2) & SettingsArray1(3) & SettingsArray1(4) & SettingsArray1(5)
+                SettingsArray1 = New String() {22, ":", AOonError, ":", termination, ":"}                      ' prepaire the Byte to Serial Port to be sent
+                Dim Writetempstring As String = SettingsArray1(zero) & SettingsArray1(one) & SettingsArray1(two) & SettingsArray1(three) & SettingsArray1(four) & SettingsArray1(five)
                 SerialPort1.Write(Writetempstring)                                    ' writes the Byte to Serial port
                 SerialPort1.DtrEnable = True
                 SerialPort1.RtsEnable = True
@@ -593,8 +593,8 @@ Partial Public Class Form1
             End If
 
             Try
-                SettingsArray1 = New String() {22, ":", AOonError, ":", 126, ":"}                      ' prepaire the Byte to Serial Port to be sent
-                Dim Writetempstring As String = SettingsArray1(0) & SettingsArray1(1) & SettingsArray1(2) & SettingsArray1(3) & SettingsArray1(4) & SettingsArray1(5)
+                SettingsArray1 = New String() {22, ":", AOonError, ":", termination, ":"}                      ' prepaire the Byte to Serial Port to be sent
+                Dim Writetempstring As String = SettingsArray1(zero) & SettingsArray1(one) & SettingsArray1(two) & SettingsArray1(three) & SettingsArray1(four) & SettingsArray1(five)
                 SerialPort1.Write(Writetempstring)                                    ' writes the Byte to Serial port
                 SerialPort1.DtrEnable = True
                 SerialPort1.RtsEnable = True
@@ -714,8 +714,8 @@ Partial Public Class Form1
             End If
 
             Try
-                SettingsArray1 = New String() {23, ":", AUselector, ":", 126, ":"}                      ' prepaire the Byte to Serial Port to be sent
-                Dim Writetempstring As String = SettingsArray1(0) & SettingsArray1(1) & SettingsArray1(2) & SettingsArray1(3) & SettingsArray1(4) & SettingsArray1(5)
+                SettingsArray1 = New String() {23, ":", AUselector, ":", termination, ":"}                      ' prepaire the Byte to Serial Port to be sent
+                Dim Writetempstring As String = SettingsArray1(zero) & SettingsArray1(one) & SettingsArray1(two) & SettingsArray1(three) & SettingsArray1(four) & SettingsArray1(five)
                 SerialPort1.Write(Writetempstring)                                    ' writes the Byte to Serial port
                 SerialPort1.DtrEnable = True
                 SerialPort1.RtsEnable = True
