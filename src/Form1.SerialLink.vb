@@ -167,10 +167,6 @@ Partial Public Class Form1
                     ' calibration frame, anything else a measurement frame.
                     If RxData(1) <> 94 Then
                         If RxData(1) <> 35 Then 'measuring data 1 (Header)
-                            Dim dummy1 As Integer = RxData(2) 'empty
-                            Dim dummy2 As Integer = RxData(3) 'empty
-                            Dim dummy3 As Integer = RxData(4) 'empty
-                            Dim dummy4 As Integer = RxData(5) 'empty
                             ' Bytes 2 to 5 form a signed little-endian Int32 in hundredths: D2 04
                             ' 00 00 gives 1234, shown as 12.34.
                             receivedValueTotal = BitConverter.ToInt32(RxData, 2)

@@ -5,12 +5,6 @@ Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Public array that stays Nothing until it is assigned, so reading an element before then
-    ''' throws NullReferenceException.
-    ''' </summary>
-    Public a() As Object
-
-    ''' <summary>
     ''' Dim at class level makes these fields Private to Form1. Numeric fields start at 0 before any
     ''' assignment.
     ''' </summary>

@@ -5,8 +5,6 @@ Public Class Start
     ''' because then no handler sets it.
     ''' </summary>
     Public LanguagePointer As Integer
-    Dim i As Integer = 0
-    Dim increment As Integer = 0
 
     ''' <summary>
     ''' Each assignment that changes a button's state fires its CheckedChanged handler, which saves
