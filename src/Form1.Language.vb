@@ -305,7 +305,7 @@ if you click to the -read sample ...- button left hand from these field.
 You can edit these value using the arrow keys or by direct input using the keyboard.
 These value represents the absorption of your calibration sample."
 
-            CBXmeasureAUText = "Switches measuring system to raw readings in absorption units (AU).
+            CHBXmeasureAUText = "Switches measuring system to raw readings in absorption units (AU).
 
 Take notice:
 The measurement in absorption units (AU) a physically determined unit for detecting light absorption,
@@ -630,7 +630,7 @@ wenn Sie auf die Schaltfläche -Lese Probe...- links neben diesem Feld klicken.
 Sie können diese Werte mit den Pfeiltasten oder durch direkte Eingabe über die Tastatur bearbeiten.
 Dieser Wert stellt die physikalische Absorption Ihrer Kalibrierprobe dar."
 
-            CBXmeasureAUText = "Umschalten des Messsystem auf Rohwerte in Absorptionseinheiten (AU).
+            CHBXmeasureAUText = "Umschalten des Messsystem auf Rohwerte in Absorptionseinheiten (AU).
 
 Hinweis:
 Die Messung in Absorptionseinheiten (AU) eine physikalisch bestimmte Einheit zum Erfassen der Lichtabsorption,
@@ -937,7 +937,7 @@ si vous cliquez sur le bouton -Lire échantillon...- situé à gauche de ce cham
 Vous pouvez éditer ces valeurs à l'aide des flèches ou en les saisissant directement depuis le clavier.
 Cette valeur représente l'absorption physique de votre échantillon de calibration."
 
-            CBXmeasureAUText = "Commutation du système de mesure sur les valeurs brutes en unités d'absorption (AU).
+            CHBXmeasureAUText = "Commutation du système de mesure sur les valeurs brutes en unités d'absorption (AU).
 
 Note :
 La mesure en unités d'absorption (AU) est une unité déterminée physiquement pour mesurer l'absorption lumineuse,
@@ -1241,7 +1241,7 @@ si hace clic en el botón -Leer muestra...- a la izquierda de este campo.
 Puede editar estos valores utilizando las teclas de flecha o introduciéndolos directamente desde el teclado.
 Este valor representa la absorción física de la muestra de calibración."
 
-            CBXmeasureAUText = "Conmutación del sistema de medición a valores brutos en unidades de absorción (AU).
+            CHBXmeasureAUText = "Conmutación del sistema de medición a valores brutos en unidades de absorción (AU).
 
 Nota:
 La medición en unidades de absorción (AU) es una unidad determinada físicamente para medir la absorción de la luz,
@@ -1540,7 +1540,7 @@ se si fa clic sul pulsante -Leggi campione....- a sinistra di questo campo.
 È possibile modificare questi valori utilizzando i tasti freccia o inserendoli direttamente dalla tastiera.
 Questo valore rappresenta l'assorbimento fisico del campione di calibrazione."
 
-            CBXmeasureAUText = "Commutazione del sistema di misura su valori grezzi in unità di assorbimento (AU).
+            CHBXmeasureAUText = "Commutazione del sistema di misura su valori grezzi in unità di assorbimento (AU).
 
 Nota:
 La misurazione in unità di assorbimento (AU) è un'unità determinata fisicamente per misurare l'assorbimento della luce,
@@ -1839,7 +1839,7 @@ als u op de -Lees monster....-knop aan de linkerkant van dit veld klikt.
 U kunt deze waarden bewerken met de pijltjestoetsen of door ze rechtstreeks via het toetsenbord in te voeren.
 Deze waarde vertegenwoordigt de fysieke absorptie van uw kalibratiemonster."
 
-            CBXmeasureAUText = "Omschakelen van het meetinstrument naar ruwe waarden in absorptie-eenheden (AU).
+            CHBXmeasureAUText = "Omschakelen van het meetinstrument naar ruwe waarden in absorptie-eenheden (AU).
 
 Opmerking:
 De meting in absorptie-eenheden (AU) is een fysisch bepaalde eenheid voor het meten van de lichtabsorptie,
@@ -1977,9 +1977,7 @@ de pijltjestoetsen of door directe invoer met het toetsenbord"
             .SetToolTip(NUDsample3, NUDsample3Text)
             .SetToolTip(NUDsample4, NUDsample4Text)
 
-            ' The control is CHBXmeasureAU and the string is CBXmeasureAUText. The names differ by
-            ' prefix, but they belong together.
-            .SetToolTip(CHBXmeasureAU, CBXmeasureAUText)
+            .SetToolTip(CHBXmeasureAU, CHBXmeasureAUText)
 
             .SetToolTip(RDBSingleWavelenght, RDBSingleWavelenghtText)
             .SetToolTip(RDBdualWavelength, RDBdualWavelengthText)

@@ -661,7 +661,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub NUDsetMaxRange_ValueChanged_1(sender As Object, e As EventArgs) Handles NUDsetMaxRange.ValueChanged
+    Private Sub NUDsetMaxRange_ValueChanged(sender As Object, e As EventArgs) Handles NUDsetMaxRange.ValueChanged
 
         ' While the port is closed the value is neither clamped nor sent.
         If SerialPort1.IsOpen = True Then

@@ -459,7 +459,7 @@ Partial Public Class Form1
 
             If RDBscatteredLight.Checked = True Then                  ' if button is checded
                 MeasuringMode = 3                                   ' =3 scattered light
-                ' If AU was checked, this raises CBXmeasureAU_CheckedChanged. That handler
+                ' If AU was checked, this raises CHBXmeasureAU_CheckedChanged. That handler
                 ' restores the cached range values, shows TableLayoutPanel8 and sends "23:0:126:"
                 ' before this handler sends "29:3:126:".
                 CHBXmeasureAU.Checked = False
@@ -622,7 +622,7 @@ Partial Public Class Form1
     ''' Switches both the display and the device between AU and the plain unit. A code 23 frame is
     ''' sent on check and on uncheck alike.
     ''' </summary>
-    Private Sub CBXmeasureAU_CheckedChanged(sender As Object, e As EventArgs) Handles CHBXmeasureAU.CheckedChanged
+    Private Sub CHBXmeasureAU_CheckedChanged(sender As Object, e As EventArgs) Handles CHBXmeasureAU.CheckedChanged
         ' If the Button is Cliced a String is written to serial port and send to UPU4
         '***********************************************************************************     
         If SerialPort1.IsOpen = True Then                                    ' if serial port is open

@@ -235,7 +235,7 @@ Partial Public Class Form1
     Dim NUDsample3Text As String
     Dim NUDsample4Text As String
 
-    Dim CBXmeasureAUText As String
+    Dim CHBXmeasureAUText As String
     Dim RDBSingleWavelenghtText As String
     Dim RDBdualWavelengthText As String
     Dim RDBscatteredLightText As String

@@ -98,7 +98,7 @@ Public Class Start
         My.Settings.Reload()
     End Sub
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles CMDlanguage.Click
+    Private Sub CMDlanguage_Click(sender As Object, e As EventArgs) Handles CMDlanguage.Click
 
         Dim mainForm As New Form1
         mainForm.Show()
