@@ -8,7 +8,7 @@ Partial Public Class Form1
     ''' Dim at class level makes these fields Private to Form1. Numeric fields start at 0 before any
     ''' assignment.
     ''' </summary>
-    Dim CalibrationPointer As Integer               'OK
+    Dim CalibrationPointer As Integer
 
     ' Array indexes and values of the frames, and 126, the byte that ends each frame.
     Const zero As Byte = 0
@@ -20,16 +20,16 @@ Partial Public Class Form1
     Const termination As Byte = 126
 
     '**************************************************************************************SetupParameters**************************************************************************************************
-    Dim MaximumRange As Decimal                     'OK
-    Dim Range As Decimal                            'OK
-    Dim Range1 As Integer                           'OK
-    Dim MaxRangeInAU As Decimal                     'OK
+    Dim MaximumRange As Decimal
+    Dim Range As Decimal
+    Dim Range1 As Integer
+    Dim MaxRangeInAU As Decimal
     ''' <summary>
     ''' Byte holds only 0 to 255. With VB's default overflow checking, assigning 256 or -1 to this
     ''' or any other Byte field throws OverflowException.
     ''' </summary>
-    Dim Damping As Byte                             'OK
-    Dim Offset As Decimal                           'OK
+    Dim Damping As Byte
+    Dim Offset As Decimal
     Dim Setpoint As Decimal
     ''' <summary>
     ''' Each field of a HighByte and LowByte pair is limited to 0 to 255 on its own.
@@ -67,7 +67,7 @@ Partial Public Class Form1
     Dim AOspan As Integer
     Dim AOonError As Byte
 
-    Dim MeasuringMode As Byte                       'OK
+    Dim MeasuringMode As Byte
 
     '********************************************************************* CalMenu *****************************************************************
 
@@ -76,9 +76,9 @@ Partial Public Class Form1
     Dim ReceivedLampVoltageHighByte As Byte
     Dim ReceivedLampVoltageLowByte As Byte
 
-    Dim ReceivedUnit As Integer                     'OK
-    Dim ReceivedUnitHighByte As Byte                'OK
-    Dim ReceivedUnitLowByte As Byte                 'OK
+    Dim ReceivedUnit As Integer
+    Dim ReceivedUnitHighByte As Byte
+    Dim ReceivedUnitLowByte As Byte
 
     Dim Sample1 As Decimal
     Dim Sample2 As Decimal
@@ -94,7 +94,7 @@ Partial Public Class Form1
     ''' Stays Nothing until assigned, so code reading it has to handle Nothing separately from a
     ''' zero-length array.
     ''' </summary>
-    Dim SettingsArray1() As String                  'OK
+    Dim SettingsArray1() As String
 
     Dim Gain As Decimal
     Dim GainMeasChSignal As Byte
@@ -102,24 +102,24 @@ Partial Public Class Form1
 
     Dim LanguagePointerII As Byte
 
-    Dim Passwort As String                          'OK
+    Dim Passwort As String
     ' The access code to the expert menus, as the transmitter's manual gives it.
     Const AccessCode As String = "7319"
 
-    Dim Unit1 As Byte                               'OK
+    Dim Unit1 As Byte
     Dim Unit2 As Byte
     Dim Unit3 As Byte
     Dim Unit4 As Byte
 
-    Dim TransferUnit As String                      'OK
+    Dim TransferUnit As String
     Dim UnitComplete As String
 
-    Dim DataTransfer As String                      'OK
+    Dim DataTransfer As String
 
-    Dim RefChannelZeroSignal As Integer             'OK
-    Dim MeasChannelZeroSignal As Integer            'OK
-    Dim RefChDarkCurrent As Integer                 'OK
-    Dim MeasChDarkCurrent As Integer                'OK
+    Dim RefChannelZeroSignal As Integer
+    Dim MeasChannelZeroSignal As Integer
+    Dim RefChDarkCurrent As Integer
+    Dim MeasChDarkCurrent As Integer
 
     Dim StopByte As Byte
     ' The bytes of a received frame that has come only in part.
